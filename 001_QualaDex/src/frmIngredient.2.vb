@@ -1,0 +1,5 @@
+Partial Public Class frmIngredient
+    Inherits System.Windows.Forms.Form
+
+
+End Class

@@ -1,0 +1,7 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class frmPreferences
+    Inherits System.Windows.Forms.Form
+
+End Class
