@@ -1,0 +1,112 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents mnuMain As System.Windows.Forms.MainMenu
+    Friend WithEvents mnuFile As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLanguage As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLicense As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents stbMain As System.Windows.Forms.StatusBar
+    Friend WithEvents stbPanelMessage As System.Windows.Forms.StatusBarPanel
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.mnuMain = New System.Windows.Forms.MainMenu(Me.components)
+        Me.mnuFile = New System.Windows.Forms.MenuItem()
+        Me.mnuExit = New System.Windows.Forms.MenuItem()
+        Me.mnuTools = New System.Windows.Forms.MenuItem()
+        Me.mnuLanguage = New System.Windows.Forms.MenuItem()
+        Me.mnuHelp = New System.Windows.Forms.MenuItem()
+        Me.mnuLicense = New System.Windows.Forms.MenuItem()
+        Me.mnuAbout = New System.Windows.Forms.MenuItem()
+        Me.stbMain = New System.Windows.Forms.StatusBar()
+        Me.stbPanelMessage = New System.Windows.Forms.StatusBarPanel()
+        CType(Me.stbPanelMessage, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'mnuMain
+        '
+        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuTools, Me.mnuHelp})
+        '
+        'mnuFile
+        '
+        Me.mnuFile.Index = 0
+        Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuExit})
+        Me.mnuFile.Text = "&File"
+        '
+        'mnuExit
+        '
+        Me.mnuExit.Index = 0
+        Me.mnuExit.Text = "E&xit"
+        '
+        'mnuTools
+        '
+        Me.mnuTools.Index = 1
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLanguage})
+        Me.mnuTools.Text = "&Tools"
+        '
+        'mnuLanguage
+        '
+        Me.mnuLanguage.Index = 0
+        Me.mnuLanguage.Text = "&Language..."
+        '
+        'mnuHelp
+        '
+        Me.mnuHelp.Index = 2
+        Me.mnuHelp.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLicense, Me.mnuAbout})
+        Me.mnuHelp.Text = "&Help"
+        '
+        'mnuLicense
+        '
+        Me.mnuLicense.Index = 0
+        Me.mnuLicense.Text = "&Licence..."
+        '
+        'mnuAbout
+        '
+        Me.mnuAbout.Index = 1
+        Me.mnuAbout.Text = "&About QualaDex..."
+        '
+        'stbMain
+        '
+        Me.stbMain.Location = New System.Drawing.Point(0, 578)
+        Me.stbMain.Name = "stbMain"
+        Me.stbMain.Panels.AddRange(New System.Windows.Forms.StatusBarPanel() {Me.stbPanelMessage})
+        Me.stbMain.ShowPanels = True
+        Me.stbMain.Size = New System.Drawing.Size(900, 22)
+        Me.stbMain.TabIndex = 0
+        '
+        'stbPanelMessage
+        '
+        Me.stbPanelMessage.AutoSize = System.Windows.Forms.StatusBarPanelAutoSize.Spring
+        Me.stbPanelMessage.Name = "stbPanelMessage"
+        Me.stbPanelMessage.Text = "Ready"
+        '
+        'frmMain
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(6, 13)
+        Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.stbMain)
+        Me.IsMdiContainer = True
+        Me.Menu = Me.mnuMain
+        Me.Name = "frmMain"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "QualaDex"
+        CType(Me.stbPanelMessage, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class

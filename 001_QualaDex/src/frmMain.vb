@@ -1,0 +1,35 @@
+''' <summary>
+''' The main window: the MDI container that holds the program's screens, its menu and status bar.
+''' </summary>
+Public Class frmMain
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        Splash_Screen = New frmSplash
+        Splash_Screen.ShowSplash(Me)
+    End Sub
+
+    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        Splash_Screen.MainProgramIsReady()
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub mnuLanguage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLanguage.Click
+        Dim fLanguage As New frmLanguage
+        fLanguage.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuLicense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLicense.Click
+        Dim fLicense As New frmLicense
+        fLicense.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
+        Dim fAbout As New frmSplash
+        fAbout.ShowAbout(Me)
+    End Sub
+End Class

@@ -1,0 +1,94 @@
+Imports Microsoft.Win32
+
+''' <summary>
+''' The program's global module: paths, the language setting, the licence globals and the
+''' string helpers the screens share.
+''' </summary>
+Public Module modCenter
+
+    Private Const RegistryPath As String = "Software\QualaDex"
+
+    ''' <summary>The UI culture name the user chose ("th", "en"); empty until chosen.</summary>
+    Public PreferredUICulture As String = ""
+
+#Region "Licence globals"
+    Public UserName As String = ""
+    Public ExpireDate As String = ""
+    Public Level As String = ""
+    Public LicMessage As String = ""
+    Public SoftwareCode As String = ""
+    Public TrialPeriod As Boolean
+    Public IsLicensed As Boolean
+    Public TrialExpired As Boolean
+    Public LicExpired As Boolean
+    Public RemainTrialDays As Integer
+    Public TrialUsedDays As Integer
+    Public MyFMLicense As FMLicense.IActiveLock
+#End Region
+
+    ''' <summary>Reads PreferredUICulture from the current user's registry key.</summary>
+    Public Sub ReadRegistryKey()
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(RegistryPath)
+            If key Is Nothing Then
+                PreferredUICulture = ""
+            Else
+                PreferredUICulture = CStr(key.GetValue("PreferredUICulture", ""))
+            End If
+        End Using
+    End Sub
+
+    ''' <summary>Saves PreferredUICulture under the current user's registry key.</summary>
+    Public Sub WriteRegistryKey()
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(RegistryPath)
+            key.SetValue("PreferredUICulture", PreferredUICulture)
+        End Using
+    End Sub
+
+    ''' <summary>The program's folder, without a trailing separator.</summary>
+    Public Function AppPath() As String
+        Return AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar, IO.Path.AltDirectorySeparatorChar)
+    End Function
+
+    ''' <summary>The user's Documents folder.</summary>
+    Public Function MyDocPath() As String
+        Return Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+    End Function
+
+    ''' <summary>
+    ''' Scrambles Value with Key so that Decryption(…, Key) gives it back; the result is Base64 text.
+    ''' </summary>
+    Public Function Encryption(ByVal Value As String, ByVal Key As Integer) As String
+        Dim data() As Byte = System.Text.Encoding.UTF8.GetBytes(Value)
+        For i As Integer = 0 To data.Length - 1
+            data(i) = data(i) Xor CByte((Key * 31 + i * 7) And &HFF)
+        Next
+        Return Convert.ToBase64String(data)
+    End Function
+
+    ''' <summary>
+    ''' The reverse of Encryption. Text that Encryption did not write gives an empty string.
+    ''' </summary>
+    Public Function Decryption(ByVal Value As String, ByVal Key As Integer) As String
+        Dim data() As Byte
+        Try
+            data = Convert.FromBase64String(Value)
+        Catch ex As FormatException
+            Return String.Empty
+        End Try
+        For i As Integer = 0 To data.Length - 1
+            data(i) = data(i) Xor CByte((Key * 31 + i * 7) And &HFF)
+        Next
+        Return System.Text.Encoding.UTF8.GetString(data)
+    End Function
+
+    ''' <summary>Scrambles a value with the fixed key the licence events and the INI markers use.</summary>
+    Public Function Encrypt(ByVal Value As String) As String
+        Return Encryption(Value, 1)
+    End Function
+
+    ''' <summary>The upgrade's renamed Replace: the same arguments as Strings.Replace.</summary>
+    Public Function Replace_Renamed(ByVal Expression As String, ByVal Find As String, ByVal Replacement As String, Optional ByVal Start As Integer = 1, Optional ByVal Count As Integer = -1, Optional ByVal Compare As CompareMethod = CompareMethod.Binary) As String
+        Return Strings.Replace(Expression, Find, Replacement, Start, Count, Compare)
+    End Function
+
+End Module
