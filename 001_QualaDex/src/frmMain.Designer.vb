@@ -16,6 +16,7 @@ Partial Class frmMain
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLanguage As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuCompact As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLicense As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem
@@ -30,6 +31,7 @@ Partial Class frmMain
         Me.mnuExit = New System.Windows.Forms.MenuItem()
         Me.mnuTools = New System.Windows.Forms.MenuItem()
         Me.mnuLanguage = New System.Windows.Forms.MenuItem()
+        Me.mnuCompact = New System.Windows.Forms.MenuItem()
         Me.mnuHelp = New System.Windows.Forms.MenuItem()
         Me.mnuLicense = New System.Windows.Forms.MenuItem()
         Me.mnuAbout = New System.Windows.Forms.MenuItem()
@@ -56,12 +58,17 @@ Partial Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 1
-        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLanguage})
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuCompact, Me.mnuLanguage})
         Me.mnuTools.Text = "&Tools"
+        '
+        'mnuCompact
+        '
+        Me.mnuCompact.Index = 0
+        Me.mnuCompact.Text = "&Compact and repair database"
         '
         'mnuLanguage
         '
-        Me.mnuLanguage.Index = 0
+        Me.mnuLanguage.Index = 1
         Me.mnuLanguage.Text = "&Language..."
         '
         'mnuHelp

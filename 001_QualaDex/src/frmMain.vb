@@ -23,6 +23,15 @@ Public Class frmMain
         fLanguage.ShowDialog(Me)
     End Sub
 
+    Private Sub mnuCompact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCompact.Click
+        Dim db As New DBUtil
+        Cursor.Current = Cursors.WaitCursor
+        If db.CompactRepairAccessDB(AppPath() & "\Data\", "FeedData.FMD") Then
+            stbMain.Panels(0).Text = "The database has been compacted."
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
     Private Sub mnuLicense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLicense.Click
         Dim fLicense As New frmLicense
         fLicense.ShowDialog(Me)

@@ -1,4 +1,5 @@
 Imports Microsoft.Win32
+Imports System.Data.OleDb
 
 ''' <summary>
 ''' The program's global module: paths, the language setting, the licence globals and the
@@ -52,6 +53,28 @@ Public Module modCenter
     ''' <summary>The user's Documents folder.</summary>
     Public Function MyDocPath() As String
         Return Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+    End Function
+
+    ''' <summary>The connection string of the program's database, AppPath()\Data\FeedData.FMD.</summary>
+    Public ReadOnly Property strConn() As String
+        Get
+            Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & AppPath() & "\Data\FeedData.FMD"
+        End Get
+    End Property
+
+    ''' <summary>The next free ID of the table: one more than its largest ID, 1 for an empty table.</summary>
+    Public Function AutoGenID(ByVal Table As String) As Long
+        Dim cnn As New OleDbConnection(strConn)
+        Dim cmd As New OleDbCommand("SELECT MAX(ID) FROM " & Table, cnn)
+        Dim reader As OleDbDataReader
+        cnn.Open()
+        Try
+            reader = cmd.ExecuteReader()
+            reader.Read()
+            Return DBUtil.Null_Long(reader.Item(0), 0) + 1
+        Finally
+            cnn.Close()
+        End Try
     End Function
 
     ''' <summary>

@@ -1,0 +1,85 @@
+-- QualaDex database (Data/FeedData.FMD): the schema a new database is made from.
+-- Types as the Jet database had them: INT for IDs and Long, DOUBLE for Double, REAL for Single,
+-- DATETIME, BIT for Yes/No, TEXT. Number columns default to 0 as in Access.
+
+CREATE TABLE Unit (ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE);
+CREATE TABLE NutType (ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE);
+CREATE TABLE IngGroup (ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE);
+CREATE TABLE Customer (ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE);
+
+CREATE TABLE Nutrient (
+    ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE, UnitID INT DEFAULT 0, TypeID INT DEFAULT 0,
+    IsDefault BIT DEFAULT 0, IsPrinted BIT DEFAULT 0, CalOption TEXT, CreatedOn DATETIME,
+    UpdatedOn DATETIME, Description TEXT);
+
+CREATE TABLE Ingredient (
+    ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE, Description TEXT, IngGroupID INT DEFAULT 0,
+    CompanyID INT DEFAULT 0, UnitID INT DEFAULT 0, PackSize INT DEFAULT 0, Price DOUBLE DEFAULT 0,
+    MinLimit DOUBLE DEFAULT 0, MaxLimit DOUBLE DEFAULT 0, Moisture DOUBLE DEFAULT 0,
+    StartQuantity DOUBLE DEFAULT 0, CreatedOn DATETIME, UpdatedOn DATETIME);
+
+CREATE TABLE IngNut (
+    IngID INT NOT NULL DEFAULT 0, OrderID INT DEFAULT 0, NutID INT NOT NULL DEFAULT 0, NutValue DOUBLE DEFAULT 0,
+    PRIMARY KEY (IngID, NutID));
+CREATE TABLE IngNut_Temp (
+    IngID INT NOT NULL DEFAULT 0, OrderID INT DEFAULT 0, NutID INT NOT NULL DEFAULT 0, NutValue DOUBLE DEFAULT 0,
+    PRIMARY KEY (IngID, NutID));
+
+CREATE TABLE Requirement (
+    ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE, Description TEXT, CreatedOn DATETIME,
+    UpdatedOn DATETIME);
+
+CREATE TABLE ReqNut (
+    ReqID INT NOT NULL DEFAULT 0, OrderID INT DEFAULT 0, NutID INT NOT NULL DEFAULT 0,
+    Min_Value DOUBLE DEFAULT 0, Max_Value DOUBLE DEFAULT 0, Ana_Value DOUBLE DEFAULT 0,
+    PRIMARY KEY (ReqID, NutID));
+CREATE TABLE ReqNut_Temp (
+    ReqID INT NOT NULL DEFAULT 0, OrderID INT DEFAULT 0, NutID INT NOT NULL DEFAULT 0,
+    Min_Value DOUBLE DEFAULT 0, Max_Value DOUBLE DEFAULT 0, Ana_Value DOUBLE DEFAULT 0,
+    PRIMARY KEY (ReqID, NutID));
+
+CREATE TABLE Equation (ID INT NOT NULL PRIMARY KEY, Name TEXT COLLATE NOCASE, Formula TEXT);
+
+CREATE TABLE RequirementEquation (
+    ReqID INT NOT NULL DEFAULT 0, EqID INT NOT NULL DEFAULT 0, DefaultValue REAL DEFAULT 0, IsVisible BIT DEFAULT 0,
+    PRIMARY KEY (ReqID, EqID));
+
+CREATE TABLE Analysis (
+    ID INT NOT NULL PRIMARY KEY, CustID INT DEFAULT 0, ReqID INT DEFAULT 0, ADFI REAL DEFAULT 0,
+    BatchSize REAL DEFAULT 0, AveCost REAL DEFAULT 0, CreatedOn DATETIME, UpdatedOn DATETIME,
+    FormulaName TEXT COLLATE NOCASE, CustomerName TEXT COLLATE NOCASE, Analyser TEXT, Description TEXT);
+
+CREATE TABLE AnaIng (
+    OrderID INT NOT NULL DEFAULT 0, AnaID INT NOT NULL DEFAULT 0, IngID INT DEFAULT 0, IngName TEXT COLLATE NOCASE,
+    AsFed_Percent DOUBLE DEFAULT 0, DM_Percent DOUBLE DEFAULT 0, Min_Limit DOUBLE DEFAULT 0,
+    Max_Limit DOUBLE DEFAULT 0, AsFed_Quantity DOUBLE DEFAULT 0, IngPrice DOUBLE DEFAULT 0,
+    PRIMARY KEY (AnaID, OrderID));
+
+CREATE TABLE AnaNut (
+    OrderID INT NOT NULL DEFAULT 0, AnaID INT NOT NULL DEFAULT 0, NutID INT DEFAULT 0, MinNut DOUBLE DEFAULT 0,
+    MaxNut DOUBLE DEFAULT 0, CalNut DOUBLE DEFAULT 0, DiffNut DOUBLE DEFAULT 0,
+    PRIMARY KEY (AnaID, OrderID));
+
+CREATE TABLE BackupFiles (
+    ID INT NOT NULL PRIMARY KEY, FileName TEXT COLLATE NOCASE, CreatedOn DATETIME, Description TEXT);
+
+CREATE TABLE RptFormulaHead (
+    AnalyseID INT NOT NULL PRIMARY KEY, FormulaName TEXT, CustomerName TEXT, Analyser TEXT,
+    ADFI REAL DEFAULT 0, RequirementName TEXT, BatchSize REAL DEFAULT 0, AveCost REAL DEFAULT 0,
+    TotalIng INT DEFAULT 0, CreatedOn DATETIME, Description TEXT);
+
+CREATE TABLE RptFormulaDetails (
+    OrderID INT NOT NULL DEFAULT 0, AnalyseID INT NOT NULL DEFAULT 0, IngName TEXT, IngPrice REAL DEFAULT 0,
+    AsFed_Quantity DOUBLE DEFAULT 0, AsFed_Percent DOUBLE DEFAULT 0, DM_Percent DOUBLE DEFAULT 0,
+    Min_Limit DOUBLE DEFAULT 0, Max_Limit DOUBLE DEFAULT 0, NutName TEXT, MinNut DOUBLE DEFAULT 0,
+    MaxNut DOUBLE DEFAULT 0, NutCalc DOUBLE DEFAULT 0, NutDiff DOUBLE DEFAULT 0,
+    PRIMARY KEY (AnalyseID, OrderID));
+
+-- The saved queries (run with CommandType.StoredProcedure), parameters in order.
+CREATE TABLE MSysQueries (Name TEXT NOT NULL PRIMARY KEY, SQL TEXT NOT NULL);
+INSERT INTO MSysQueries VALUES ('QryUpdateIngredientNameDescription',
+    'UPDATE Ingredient SET Name = ?, Description = ? WHERE ID = ?');
+INSERT INTO MSysQueries VALUES ('QryUpdateRequirementNameDescription',
+    'UPDATE Requirement SET Name = ?, Description = ? WHERE ID = ?');
+INSERT INTO MSysQueries VALUES ('QryUpdateAnalyseNameDescription',
+    'UPDATE Analysis SET FormulaName = ?, CustomerName = ?, Analyser = ?, Description = ? WHERE ID = ?');
