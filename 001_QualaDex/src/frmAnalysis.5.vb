@@ -349,8 +349,7 @@ Partial Public Class frmAnalysis
     End Sub
 
     Public Sub SetMainFormToolbar(ByVal bShow As Boolean)
-        ' The analysis toolbar on the parent frmMain is set off, whatever bShow holds.
-        CType(MdiParent, frmMain).SetAnalyseToolbar(False)
+        CType(MdiParent, frmMain).SetAnalyseToolbar(bShow)
     End Sub
 
 End Class

@@ -20,6 +20,11 @@ Partial Class frmMain
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLicense As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFormula As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuNewAnalysis As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOpenAnalysis As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuReport As System.Windows.Forms.MenuItem
+    Friend WithEvents tlbAnalyse As BeldaBex.VSToolbar
     Friend WithEvents stbMain As System.Windows.Forms.StatusBar
     Friend WithEvents stbPanelMessage As System.Windows.Forms.StatusBarPanel
 
@@ -35,6 +40,11 @@ Partial Class frmMain
         Me.mnuHelp = New System.Windows.Forms.MenuItem()
         Me.mnuLicense = New System.Windows.Forms.MenuItem()
         Me.mnuAbout = New System.Windows.Forms.MenuItem()
+        Me.mnuFormula = New System.Windows.Forms.MenuItem()
+        Me.mnuNewAnalysis = New System.Windows.Forms.MenuItem()
+        Me.mnuOpenAnalysis = New System.Windows.Forms.MenuItem()
+        Me.mnuReport = New System.Windows.Forms.MenuItem()
+        Me.tlbAnalyse = New BeldaBex.VSToolbar()
         Me.stbMain = New System.Windows.Forms.StatusBar()
         Me.stbPanelMessage = New System.Windows.Forms.StatusBarPanel()
         CType(Me.stbPanelMessage, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -42,7 +52,7 @@ Partial Class frmMain
         '
         'mnuMain
         '
-        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuTools, Me.mnuHelp})
+        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuFormula, Me.mnuTools, Me.mnuHelp})
         '
         'mnuFile
         '
@@ -55,9 +65,46 @@ Partial Class frmMain
         Me.mnuExit.Index = 0
         Me.mnuExit.Text = "E&xit"
         '
+        'mnuFormula
+        '
+        Me.mnuFormula.Index = 1
+        Me.mnuFormula.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNewAnalysis, Me.mnuOpenAnalysis, Me.mnuReport})
+        Me.mnuFormula.Text = "F&ormula"
+        '
+        'mnuNewAnalysis
+        '
+        Me.mnuNewAnalysis.Index = 0
+        Me.mnuNewAnalysis.Text = "&New analysis"
+        '
+        'mnuOpenAnalysis
+        '
+        Me.mnuOpenAnalysis.Index = 1
+        Me.mnuOpenAnalysis.Text = "&Open analysis..."
+        '
+        'mnuReport
+        '
+        Me.mnuReport.Index = 2
+        Me.mnuReport.Text = "&Report..."
+        '
+        'tlbAnalyse
+        '
+        Me.tlbAnalyse.Dock = System.Windows.Forms.DockStyle.Top
+        Me.tlbAnalyse.Name = "tlbAnalyse"
+        Me.tlbAnalyse.Size = New System.Drawing.Size(900, 30)
+        Me.tlbAnalyse.Visible = False
+        Dim analyseButtons() As String = {"Save", "Least cost (F12)", "Auto (F11)", "Print preview"}
+        For i As Integer = 0 To analyseButtons.Length - 1
+            Dim button As New BeldaBex.VSToolbarButton()
+            button.Text = analyseButtons(i)
+            button.Width = 110
+            button.Top = 3
+            button.Height = 24
+            Me.tlbAnalyse.Buttons.Add(button)
+        Next
+        '
         'mnuTools
         '
-        Me.mnuTools.Index = 1
+        Me.mnuTools.Index = 2
         Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuCompact, Me.mnuLanguage})
         Me.mnuTools.Text = "&Tools"
         '
@@ -73,7 +120,7 @@ Partial Class frmMain
         '
         'mnuHelp
         '
-        Me.mnuHelp.Index = 2
+        Me.mnuHelp.Index = 3
         Me.mnuHelp.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLicense, Me.mnuAbout})
         Me.mnuHelp.Text = "&Help"
         '
@@ -106,6 +153,7 @@ Partial Class frmMain
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 13)
         Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.tlbAnalyse)
         Me.Controls.Add(Me.stbMain)
         Me.IsMdiContainer = True
         Me.Menu = Me.mnuMain

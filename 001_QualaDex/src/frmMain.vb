@@ -14,6 +14,44 @@ Public Class frmMain
         Splash_Screen.MainProgramIsReady()
     End Sub
 
+    ''' <summary>Shows the analysis toolbar while an analysis is the active window.</summary>
+    Public Sub SetAnalyseToolbar(ByVal bShow As Boolean)
+        tlbAnalyse.Visible = bShow
+    End Sub
+
+    Private Sub tlbAnalyse_ButtonClick(ByVal Index As Integer) Handles tlbAnalyse.ButtonClick
+        Dim analysis As frmAnalysis = TryCast(ActiveMdiChild, frmAnalysis)
+        If analysis Is Nothing Then Return
+        Select Case Index
+            Case 0
+                analysis.SaveAnalysed()
+            Case 1
+                analysis.Formulation_LP()
+            Case 2
+                analysis.Formulation_Auto()
+            Case 3
+                analysis.PreviewFormula()
+        End Select
+    End Sub
+
+    Private Sub mnuNewAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNewAnalysis.Click
+        Dim analysis As New frmAnalysis
+        analysis.MdiParent = Me
+        analysis.Show()
+    End Sub
+
+    Private Sub mnuOpenAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpenAnalysis.Click
+        Dim analysis As New frmAnalysis
+        analysis.MdiParent = Me
+        analysis.Show()
+        analysis.OpenFormula()
+    End Sub
+
+    Private Sub mnuReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReport.Click
+        Dim fSelect As New frmSelFormula(1)
+        fSelect.ShowDialog(Me)
+    End Sub
+
     Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub

@@ -78,6 +78,67 @@ Public Module modCenter
     End Function
 
     ''' <summary>
+    ''' Reads a number the user typed or the screen shows ("1,234.50"): Nothing when it is empty or
+    ''' not a number.
+    ''' </summary>
+    Private Function ParseNumber(ByVal Value As Object) As Nullable(Of Double)
+        If Value Is Nothing OrElse Value Is DBNull.Value Then Return Nothing
+        Dim number As Double
+        If Double.TryParse(CStr(Value).Replace(",", "").Trim(), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, number) Then Return number
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The value as plain number text of the given type, for SQL and for CDbl: "1,234.50" gives
+    ''' "1234.5" (Double) or "1235" (Integer). Empty, Nothing or non-numeric values give DefaultValue.
+    ''' </summary>
+    Public Function CheckTextValue(ByVal Value As Object, ByVal ValueType As Type, ByVal DefaultValue As String) As String
+        Dim number As Nullable(Of Double) = ParseNumber(Value)
+        If Not number.HasValue Then Return DefaultValue
+        If ValueType Is GetType(Integer) OrElse ValueType Is GetType(Long) OrElse ValueType Is GetType(Short) Then
+            Return CLng(number.Value).ToString(Globalization.CultureInfo.InvariantCulture)
+        ElseIf ValueType Is GetType(Single) Then
+            Return CSng(number.Value).ToString("R", Globalization.CultureInfo.InvariantCulture)
+        End If
+        Return number.Value.ToString("R", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
+    ''' The value formatted for the screen ("#,##0.00" gives "1,234.50"). Empty or non-numeric
+    ''' values, and the -1 that Null_Double/Null_Integer return for NULL, give IfEmpty.
+    ''' </summary>
+    Public Function ReturnStringValue(ByVal Value As Object, ByVal ValueType As Type, ByVal Format As String, ByVal IfEmpty As String) As String
+        Dim number As Nullable(Of Double) = ParseNumber(Value)
+        If Not number.HasValue OrElse number.Value = -1 Then Return IfEmpty
+        If ValueType Is GetType(Integer) OrElse ValueType Is GetType(Long) Then
+            Return CLng(number.Value).ToString(Format, Globalization.CultureInfo.InvariantCulture)
+        End If
+        Return number.Value.ToString(Format, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>True for a key a whole-number box takes: a digit or Backspace.</summary>
+    Public Function ValidateNumeric(ByVal KeyAscii As Integer) As Boolean
+        Return Char.IsDigit(ChrW(KeyAscii)) OrElse KeyAscii = 8
+    End Function
+
+    ''' <summary>
+    ''' True for a key a decimal box takes, given the box's text so far: a digit, the first ".",
+    ''' a control key; with AllowMinus also a "-" at the start.
+    ''' </summary>
+    Public Function ValidateNumeric(ByVal KeyAscii As Integer, ByVal Text As String, ByVal AllowMinus As Boolean) As Boolean
+        Dim key As Char = ChrW(KeyAscii)
+        If Char.IsDigit(key) OrElse Char.IsControl(key) Then Return True
+        If key = "."c Then Return Not Text.Contains(".")
+        If key = "-"c Then Return AllowMinus AndAlso Not Text.Contains("-")
+        Return False
+    End Function
+
+    ''' <summary>True when the text is a number.</summary>
+    Public Function ValidateNumeric(ByVal Text As String) As Boolean
+        Return ParseNumber(Text).HasValue
+    End Function
+
+    ''' <summary>
     ''' Scrambles Value with Key so that Decryption(…, Key) gives it back; the result is Base64 text.
     ''' </summary>
     Public Function Encryption(ByVal Value As String, ByVal Key As Integer) As String

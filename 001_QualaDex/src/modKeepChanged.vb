@@ -1,4 +1,11 @@
 Friend Module modKeepChanged
+    ''' <summary>What KeepChangedData returns: save, drop the changes, or stay.</summary>
+    Public Enum SaveValue
+        Yes = 0
+        No = 1
+        Cancel = 2
+    End Enum
+
     Private MyResMgr As New Resources.ResourceManager("QualaDex.Message_String", GetType(modKeepChanged).Module.Assembly)
     ' You can use the optional altText parameter of the KeepChangedData function
     ' to specify the text in the Save Changes message.
