@@ -18,7 +18,7 @@ Public Module UiHelper
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If Not before.Contains(f) AndAlso f.Visible Then
+                                       If Not before.Contains(f) AndAlso f.Visible AndAlso f.GetType().Name <> "MessageBoxForm" Then
                                            timer.Stop()
                                            seen = f.Name
                                            If onShown IsNot Nothing Then onShown(f)
@@ -32,4 +32,69 @@ Public Module UiHelper
         timer.Stop()
         Return seen
     End Function
+
+    Private ReadOnly Shown_Messages As New List(Of String)
+    Private Watcher As Threading.Thread
+
+    ''' <summary>
+    ''' Closes every message box as soon as it shows, from a thread of its own, and keeps its text:
+    ''' the screens tell the user of each save with one.
+    ''' </summary>
+    Public Sub DismissMessageBoxes()
+        If Watcher IsNot Nothing Then Return
+        Watcher = New Threading.Thread(Sub()
+                                           Do
+                                               Threading.Thread.Sleep(50)
+                                               Dim boxes As New List(Of Form)
+                                               Try
+                                                   For Each f As Form In Application.OpenForms
+                                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.IsHandleCreated Then boxes.Add(f)
+                                                   Next
+                                               Catch ex As InvalidOperationException
+                                               End Try
+                                               For Each box In boxes
+                                                   Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                   SyncLock Shown_Messages
+                                                       Shown_Messages.Add(CStr(field.GetValue(box)))
+                                                   End SyncLock
+                                                   Try
+                                                       box.Invoke(New Action(Sub() box.Close()))
+                                                   Catch ex As Exception
+                                                   End Try
+                                               Next
+                                           Loop
+                                       End Sub) With {.IsBackground = True}
+        Watcher.Start()
+    End Sub
+
+    ''' <summary>Runs the action and returns the texts of the message boxes it showed, joined by " | ".</summary>
+    Public Function MessageOf(ByVal action As Action) As String
+        DismissMessageBoxes()
+        SyncLock Shown_Messages
+            Shown_Messages.Clear()
+        End SyncLock
+        action()
+        SyncLock Shown_Messages
+            Return String.Join(" | ", Shown_Messages)
+        End SyncLock
+    End Function
+
+    ''' <summary>Shows a form without blocking and lets it load.</summary>
+    Public Function Shown(Of T As Form)(ByVal form As T) As T
+        DismissMessageBoxes()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>Closes a screen that fades out on a timer, and waits until it has gone.</summary>
+    Public Sub CloseFading(ByVal form As Form)
+        form.Close()
+        Dim until As Date = Now.AddSeconds(5)
+        While Not form.IsDisposed AndAlso form.Visible AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        form.Dispose()
+    End Sub
 End Module

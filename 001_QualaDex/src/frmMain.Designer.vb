@@ -20,6 +20,14 @@ Partial Class frmMain
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLicense As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuData As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuNutrients As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuIngredients As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRequirements As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuNutTypes As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuIngGroups As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuUnits As System.Windows.Forms.MenuItem
     Friend WithEvents mnuFormula As System.Windows.Forms.MenuItem
     Friend WithEvents mnuNewAnalysis As System.Windows.Forms.MenuItem
     Friend WithEvents mnuOpenAnalysis As System.Windows.Forms.MenuItem
@@ -40,6 +48,14 @@ Partial Class frmMain
         Me.mnuHelp = New System.Windows.Forms.MenuItem()
         Me.mnuLicense = New System.Windows.Forms.MenuItem()
         Me.mnuAbout = New System.Windows.Forms.MenuItem()
+        Me.mnuData = New System.Windows.Forms.MenuItem()
+        Me.mnuNutrients = New System.Windows.Forms.MenuItem()
+        Me.mnuIngredients = New System.Windows.Forms.MenuItem()
+        Me.mnuRequirements = New System.Windows.Forms.MenuItem()
+        Me.mnuOptions = New System.Windows.Forms.MenuItem()
+        Me.mnuNutTypes = New System.Windows.Forms.MenuItem()
+        Me.mnuIngGroups = New System.Windows.Forms.MenuItem()
+        Me.mnuUnits = New System.Windows.Forms.MenuItem()
         Me.mnuFormula = New System.Windows.Forms.MenuItem()
         Me.mnuNewAnalysis = New System.Windows.Forms.MenuItem()
         Me.mnuOpenAnalysis = New System.Windows.Forms.MenuItem()
@@ -52,7 +68,7 @@ Partial Class frmMain
         '
         'mnuMain
         '
-        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuFormula, Me.mnuTools, Me.mnuHelp})
+        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuData, Me.mnuFormula, Me.mnuTools, Me.mnuHelp})
         '
         'mnuFile
         '
@@ -65,9 +81,51 @@ Partial Class frmMain
         Me.mnuExit.Index = 0
         Me.mnuExit.Text = "E&xit"
         '
+        'mnuData
+        '
+        Me.mnuData.Index = 1
+        Me.mnuData.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNutrients, Me.mnuIngredients, Me.mnuRequirements})
+        Me.mnuData.Text = "&Data"
+        '
+        'mnuNutrients
+        '
+        Me.mnuNutrients.Index = 0
+        Me.mnuNutrients.Text = "&Nutrients..."
+        '
+        'mnuIngredients
+        '
+        Me.mnuIngredients.Index = 1
+        Me.mnuIngredients.Text = "&Ingredients..."
+        '
+        'mnuRequirements
+        '
+        Me.mnuRequirements.Index = 2
+        Me.mnuRequirements.Text = "&Requirements..."
+        '
+        'mnuOptions
+        '
+        Me.mnuOptions.Index = 0
+        Me.mnuOptions.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNutTypes, Me.mnuIngGroups, Me.mnuUnits})
+        Me.mnuOptions.Text = "&Options"
+        '
+        'mnuNutTypes
+        '
+        Me.mnuNutTypes.Index = 0
+        Me.mnuNutTypes.Text = "Nutrient &types..."
+        '
+        'mnuIngGroups
+        '
+        Me.mnuIngGroups.Index = 1
+        Me.mnuIngGroups.Text = "Ingredient &groups..."
+        '
+        'mnuUnits
+        '
+        Me.mnuUnits.Index = 2
+        Me.mnuUnits.Text = "&Units..."
+        '
         'mnuFormula
         '
-        Me.mnuFormula.Index = 1
+        Me.mnuFormula.Index = 2
         Me.mnuFormula.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNewAnalysis, Me.mnuOpenAnalysis, Me.mnuReport})
         Me.mnuFormula.Text = "F&ormula"
         '
@@ -104,23 +162,23 @@ Partial Class frmMain
         '
         'mnuTools
         '
-        Me.mnuTools.Index = 2
-        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuCompact, Me.mnuLanguage})
+        Me.mnuTools.Index = 3
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions, Me.mnuCompact, Me.mnuLanguage})
         Me.mnuTools.Text = "&Tools"
         '
         'mnuCompact
         '
-        Me.mnuCompact.Index = 0
+        Me.mnuCompact.Index = 1
         Me.mnuCompact.Text = "&Compact and repair database"
         '
         'mnuLanguage
         '
-        Me.mnuLanguage.Index = 1
+        Me.mnuLanguage.Index = 2
         Me.mnuLanguage.Text = "&Language..."
         '
         'mnuHelp
         '
-        Me.mnuHelp.Index = 3
+        Me.mnuHelp.Index = 4
         Me.mnuHelp.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLicense, Me.mnuAbout})
         Me.mnuHelp.Text = "&Help"
         '

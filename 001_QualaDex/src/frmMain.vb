@@ -52,6 +52,40 @@ Public Class frmMain
         fSelect.ShowDialog(Me)
     End Sub
 
+    Private Sub ShowOptions(ByVal tab As Integer)
+        Dim fOption As New frmOption
+        fOption.SelectedTab = tab
+        fOption.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuNutTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNutTypes.Click
+        ShowOptions(0)
+    End Sub
+
+    Private Sub mnuIngGroups_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIngGroups.Click
+        ShowOptions(1)
+    End Sub
+
+    Private Sub mnuUnits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUnits.Click
+        ShowOptions(2)
+    End Sub
+
+    Private Sub mnuNutrients_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNutrients.Click
+        Dim fNutrient As New frmNutrient(0)
+        fNutrient.ShowDialog(Me)
+    End Sub
+
+    ''' <summary>Top-level dialogs owned by this window: their nutrient pick finds them by Owner.Name.</summary>
+    Private Sub mnuIngredients_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIngredients.Click
+        Dim fIngredient As New frmIngredient(0)
+        fIngredient.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuRequirements_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRequirements.Click
+        Dim fRequirement As New frmRequirement(0)
+        fRequirement.ShowDialog(Me)
+    End Sub
+
     Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub

@@ -507,9 +507,9 @@ Public Class frmNutrient
         If nRec <> 0 Then
             IsFindNut = True
             With lstNutrient
-                .DataSource = NutDS.Tables("NutList")
                 .DisplayMember = "Name"
                 .ValueMember = "ID"
+                .DataSource = NutDS.Tables("NutList")
                 ' Leaves no item selected, so the detail fields stay empty until the user picks
                 ' one.
                 .SelectedIndex = -1

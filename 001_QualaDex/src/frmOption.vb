@@ -88,8 +88,7 @@ Public Class frmOption
     End Sub
 
     ''' <summary>
-    ''' Reloads all three lists into ds. On the first call IsFind must be False, because the tables
-    ''' do not exist yet and Clear would fail. On later calls each table is emptied first, so Fill
+    ''' Reloads all three lists into ds. A table that already exists is emptied first, so Fill
     ''' does not append the same rows again.
     ''' </summary>
     Private Sub CreateDataSet()
@@ -104,7 +103,7 @@ Public Class frmOption
             .Open()
         End With
         strCmd = "SELECT * FROM NutType ORDER BY ID"
-        If IsFind Then
+        If ds.Tables("NutType") IsNot Nothing Then
             ds.Tables("NutType").Clear()
         End If
         da = New OleDbDataAdapter(strCmd, Conn)
@@ -117,7 +116,7 @@ Public Class frmOption
             .ConnectionString = strConn
             .Open()
         End With
-        If IsFind Then
+        If ds.Tables("iGroup") IsNot Nothing Then
             ds.Tables("iGroup").Clear()
         End If
         da = New OleDbDataAdapter(strCmd, Conn)
@@ -132,7 +131,7 @@ Public Class frmOption
             .ConnectionString = strConn
             .Open()
         End With
-        If IsFind Then
+        If ds.Tables("Unit") IsNot Nothing Then
             ds.Tables("Unit").Clear()
         End If
         da = New OleDbDataAdapter(strCmd, Conn)
@@ -141,8 +140,7 @@ Public Class frmOption
     End Sub
 
     ''' <summary>
-    ''' An empty table leaves the grid unbound and returns early with IsFind False. The three Bind
-    ''' methods run in a row, so IsFind ends up reflecting whichever ran last.
+    ''' An empty table leaves the grid unbound and returns early with IsFind False.
     ''' </summary>
     Private Sub BindNutTypeGrid()
         If ds.Tables("NutType").Rows.Count = 0 Then
@@ -622,10 +620,11 @@ Public Class frmOption
         ActionFlag_IGroup = ""
         ActionFlag_Unit = ""
         ' Each grid is moved back to the row last picked in it. After an add, this is the row
-        ' picked before Add was pressed, not the new row.
-        grdNutType.CurrentRowIndex = UserSelect_NType
-        grdIngGroup.CurrentRowIndex = UserSelect_IGroup
-        grdUnit.CurrentRowIndex = UserSelect_Unit
+        ' picked before Add was pressed, not the new row. Mono's DataGrid takes a current row
+        ' only once it is bound and its window exists (a grid on a tab not yet shown has none).
+        If grdNutType.DataSource IsNot Nothing AndAlso grdNutType.IsHandleCreated Then grdNutType.CurrentRowIndex = UserSelect_NType
+        If grdIngGroup.DataSource IsNot Nothing AndAlso grdIngGroup.IsHandleCreated Then grdIngGroup.CurrentRowIndex = UserSelect_IGroup
+        If grdUnit.DataSource IsNot Nothing AndAlso grdUnit.IsHandleCreated Then grdUnit.CurrentRowIndex = UserSelect_Unit
     End Sub
 
     Private Sub CancelAddEdit()
