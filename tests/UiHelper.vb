@@ -34,6 +34,14 @@ Public Module UiHelper
     End Function
 
     Private ReadOnly Shown_Messages As New List(Of String)
+    Private ReadOnly Answers As New Queue(Of DialogResult)
+
+    ''' <summary>The next message box that asks a question is answered with this (else OK closes it).</summary>
+    Public Sub Answer(ByVal result As DialogResult)
+        SyncLock Answers
+            Answers.Enqueue(result)
+        End SyncLock
+    End Sub
     Private Watcher As Threading.Thread
 
     ''' <summary>
@@ -57,8 +65,12 @@ Public Module UiHelper
                                                    SyncLock Shown_Messages
                                                        Shown_Messages.Add(CStr(field.GetValue(box)))
                                                    End SyncLock
+                                                   Dim result As DialogResult = DialogResult.OK
+                                                   SyncLock Answers
+                                                       If Answers.Count > 0 Then result = Answers.Dequeue()
+                                                   End SyncLock
                                                    Try
-                                                       box.Invoke(New Action(Sub() box.Close()))
+                                                       box.Invoke(New Action(Sub() box.DialogResult = result))
                                                    Catch ex As Exception
                                                    End Try
                                                Next

@@ -48,8 +48,10 @@ Partial Public Class frmIngredient
                 objReader.Read()
                 lblIngredientID.Text = objReader.Item("ID")
                 Me.txtIngName.Text = DBUtil.Null_String(objReader.Item("Name"), "")
-                Me.cboIngGroup.SelectedValue = DBUtil.Null_Long(objReader.Item("IngGroupID"), -1)
-                Me.cboUnit.SelectedValue = DBUtil.Null_Long(objReader.Item("UnitID"), -1)
+                ' The combos hold the IDs as Integer, and Mono's ListControl matches SelectedValue
+                ' by Equals, so the value must be an Integer too.
+                Me.cboIngGroup.SelectedValue = DBUtil.Null_Integer(objReader.Item("IngGroupID"), -1)
+                Me.cboUnit.SelectedValue = DBUtil.Null_Integer(objReader.Item("UnitID"), -1)
                 Me.txtIngSize.Text = ReturnStringValue(DBUtil.Null_Integer(objReader.Item("PackSize"), -1), GetType(Integer), "#,##0", "")
                 Me.txtIngPrice.Text = ReturnStringValue(DBUtil.Null_Double(objReader.Item("Price"), -1), GetType(Double), "#,##0.00", "")
                 Me.txtIngLimitMax.Text = ReturnStringValue(DBUtil.Null_Double(objReader.Item("MaxLimit"), -1), GetType(Double), "#,##0.00", "")
@@ -286,12 +288,12 @@ Partial Public Class frmIngredient
             IsFindIngredient = True
             oListBox = lstIngredient
             With oListBox
-                ' bind du lieu ra ListBox lstIngredient
-                .DataSource = IngDS.Tables("IngList")
                 ' Giá trị thể hiện trên Listbox là Name
                 .DisplayMember = "Name"
                 ' Giá trị lay ra để xử lý là ID
                 .ValueMember = "ID"
+                ' bind du lieu ra ListBox lstIngredient
+                .DataSource = IngDS.Tables("IngList")
                 '  chọn -1 cho listbox lstIngredient
                 .SelectedIndex = -1
             End With
@@ -509,6 +511,7 @@ Partial Public Class frmIngredient
         End With
         ' tao bang ve du lieu
         IngDA = New OleDbDataAdapter(strSQL, IngConnect)
+        If IngDS.Tables("DefaultNutID") IsNot Nothing Then IngDS.Tables("DefaultNutID").Clear()
         IngDA.Fill(IngDS, "DefaultNutID")
         Row_Count = IngDS.Tables("DefaultNutID").Rows.Count
         If Row_Count <> 0 Then

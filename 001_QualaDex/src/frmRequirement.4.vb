@@ -712,9 +712,9 @@ Partial Public Class frmRequirement
       If i <> 0 Then
          IsFindRequirement = True
          With lstRequirement
-            .DataSource = ReqDataSet.Tables("ReqList")
             .DisplayMember = "Name"
             .ValueMember = "ID"
+            .DataSource = ReqDataSet.Tables("ReqList")
             ' Setting DataSource selects the first item. Resetting to -1 leaves no requirement
             ' loaded after rebinding.
             .SelectedIndex = -1

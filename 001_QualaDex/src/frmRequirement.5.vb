@@ -274,6 +274,7 @@ Partial Public Class frmRequirement
         End With
 
         ReqDataAdapter = New OleDbDataAdapter(strSQL, ReqConnect)
+        If ReqDataSet.Tables("DefNutID") IsNot Nothing Then ReqDataSet.Tables("DefNutID").Clear()
         ReqDataAdapter.Fill(ReqDataSet, "DefNutID")
 
 
