@@ -6,9 +6,10 @@ Public Module TestDb
         End Get
     End Property
 
-    ''' <summary>Deletes the database, so the next connection makes it again from Data/FeedData.sql.</summary>
+    ''' <summary>Deletes the database and lets the program make it again from Data/FeedData.sql.</summary>
     Public Sub Fresh()
         If IO.File.Exists(FilePath) Then IO.File.Delete(FilePath)
+        QualaDex.modCenter.AutoGenID("Unit")
     End Sub
 
     ''' <summary>Runs SQL on the database file directly (for a test's own rows), parameters by position.</summary>

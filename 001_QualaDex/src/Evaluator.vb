@@ -50,26 +50,27 @@ Public Class Evaluator
     End Function
 
     Private Function ParseProduct() As Double
-        Dim value As Double = ParsePower()
+        Dim value As Double = ParseUnary()
         Do
             Select Case Peek()
                 Case "*"c, "×"c
                     m_Pos += 1
-                    value *= ParsePower()
+                    value *= ParseUnary()
                 Case "/"c, "÷"c
                     m_Pos += 1
-                    value /= ParsePower()
+                    value /= ParseUnary()
                 Case Else
                     Return value
             End Select
         Loop
     End Function
 
+    ''' <summary>A power binds tighter than a sign: -2 ^ 2 is -4.</summary>
     Private Function ParsePower() As Double
-        Dim value As Double = ParseUnary()
+        Dim value As Double = ParseAtom()
         If Peek() = "^"c Then
             m_Pos += 1
-            Return Math.Pow(value, ParsePower())
+            Return Math.Pow(value, ParseUnary())
         End If
         Return value
     End Function
@@ -86,7 +87,7 @@ Public Class Evaluator
                 m_Pos += 1
                 Return Math.Sqrt(ParseUnary())
         End Select
-        Return ParseAtom()
+        Return ParsePower()
     End Function
 
     Private Function ParseAtom() As Double

@@ -24,6 +24,8 @@ Partial Class frmMain
     Friend WithEvents mnuNutrients As System.Windows.Forms.MenuItem
     Friend WithEvents mnuIngredients As System.Windows.Forms.MenuItem
     Friend WithEvents mnuRequirements As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuEquations As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuReqEquations As System.Windows.Forms.MenuItem
     Friend WithEvents mnuOptions As System.Windows.Forms.MenuItem
     Friend WithEvents mnuNutTypes As System.Windows.Forms.MenuItem
     Friend WithEvents mnuIngGroups As System.Windows.Forms.MenuItem
@@ -52,6 +54,8 @@ Partial Class frmMain
         Me.mnuNutrients = New System.Windows.Forms.MenuItem()
         Me.mnuIngredients = New System.Windows.Forms.MenuItem()
         Me.mnuRequirements = New System.Windows.Forms.MenuItem()
+        Me.mnuEquations = New System.Windows.Forms.MenuItem()
+        Me.mnuReqEquations = New System.Windows.Forms.MenuItem()
         Me.mnuOptions = New System.Windows.Forms.MenuItem()
         Me.mnuNutTypes = New System.Windows.Forms.MenuItem()
         Me.mnuIngGroups = New System.Windows.Forms.MenuItem()
@@ -84,7 +88,7 @@ Partial Class frmMain
         'mnuData
         '
         Me.mnuData.Index = 1
-        Me.mnuData.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNutrients, Me.mnuIngredients, Me.mnuRequirements})
+        Me.mnuData.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNutrients, Me.mnuIngredients, Me.mnuRequirements, Me.mnuEquations, Me.mnuReqEquations})
         Me.mnuData.Text = "&Data"
         '
         'mnuNutrients
@@ -101,6 +105,16 @@ Partial Class frmMain
         '
         Me.mnuRequirements.Index = 2
         Me.mnuRequirements.Text = "&Requirements..."
+        '
+        'mnuEquations
+        '
+        Me.mnuEquations.Index = 3
+        Me.mnuEquations.Text = "&Equations..."
+        '
+        'mnuReqEquations
+        '
+        Me.mnuReqEquations.Index = 4
+        Me.mnuReqEquations.Text = "Requirement e&quations..."
         '
         'mnuOptions
         '

@@ -86,6 +86,16 @@ Public Class frmMain
         fRequirement.ShowDialog(Me)
     End Sub
 
+    Private Sub mnuEquations_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEquations.Click
+        Dim fEquation As New frmEquation
+        fEquation.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuReqEquations_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReqEquations.Click
+        Dim fReqEquation As New frmRequirmentEquation
+        fReqEquation.ShowDialog(Me)
+    End Sub
+
     Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub
