@@ -99,6 +99,17 @@ Public Module UiHelper
         Return form
     End Function
 
+    ''' <summary>The main window, shown, once its splash has gone and enabled it.</summary>
+    Public Function MainWindow() As QualaDex.frmMain
+        Dim main = Shown(New QualaDex.frmMain)
+        Dim until As Date = Now.AddSeconds(10)
+        While Not main.Enabled AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return main
+    End Function
+
     ''' <summary>Closes a screen that fades out on a timer, and waits until it has gone.</summary>
     Public Sub CloseFading(ByVal form As Form)
         form.Close()

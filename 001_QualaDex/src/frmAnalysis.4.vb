@@ -250,8 +250,8 @@ Partial Public Class frmAnalysis
                 If IngredientCount < intOrderID Then
                     'if ingredient count less than order ID, ingredient count is set to value of intOrderID + 1
                     IngredientCount = intOrderID + 1
-                ElseIf IngredientCount > intOrderID Then
-                    'if ingredient count greater than order ID, ingredient count increases by 1
+                ElseIf IngredientCount >= intOrderID Then
+                    'if ingredient count reaches the order ID, ingredient count increases by 1
                     IngredientCount += 1
                 End If
             End With

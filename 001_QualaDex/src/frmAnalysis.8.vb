@@ -33,9 +33,9 @@ Partial Public Class frmAnalysis
 
         _fmInitializing = True
         da.Fill(ds, "Requirement")
-        cboRequirement.DataSource = ds.Tables("Requirement")
         cboRequirement.DisplayMember = "Name"
         cboRequirement.ValueMember = "ID"
+        cboRequirement.DataSource = ds.Tables("Requirement")
         _fmInitializing = False
         NewAnalysis()
     End Sub

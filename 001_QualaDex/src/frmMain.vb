@@ -103,6 +103,9 @@ Public Class frmMain
     Private Sub mnuLanguage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLanguage.Click
         Dim fLanguage As New frmLanguage
         fLanguage.ShowDialog(Me)
+        For Each child As Form In MdiChildren
+            If TypeOf child Is frmAnalysis Then CType(child, frmAnalysis).ChangeAnalysisFormUI()
+        Next
     End Sub
 
     Private Sub mnuCompact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCompact.Click

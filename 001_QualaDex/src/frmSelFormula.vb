@@ -27,7 +27,11 @@ Public Class frmSelFormula
     ''' <summary>Hands the chosen formula on (0 when none is chosen).</summary>
     Private Sub Choose(ByVal ID As Integer)
         If m_Mode = 2 Then
-            CType(Me.Owner, frmAnalysis).OpenFormulaID = ID
+            ' A dialog shown from an MDI child is owned by the main window; the analysis is its
+            ' active child.
+            Dim analysis As frmAnalysis = TryCast(Me.Owner, frmAnalysis)
+            If analysis Is Nothing Then analysis = CType(CType(Me.Owner, frmMain).ActiveMdiChild, frmAnalysis)
+            analysis.OpenFormulaID = ID
         ElseIf ID > 0 Then
             modReport.SelectID = ID
             modReport.PreviewSelectedFormula()
