@@ -121,4 +121,58 @@ Public Class AnalysisTests
             main.Dispose()
         End Try
     End Sub
+
+    ''' <summary>An analysis of the three feed ingredients, 400 each, against the requirement.</summary>
+    Private Shared Function ThreeIngredients(ByVal main As frmMain) As frmAnalysis
+        Dim analysis = NewAnalysis(main)
+        For Each code In {"1", "2", "3"}
+            AddIngredient(analysis, code, "400")
+        Next
+        Return analysis
+    End Function
+
+    <Fact>
+    Public Sub LeastCostFormulationWithLpSolveMeetsTheLimitsAtTheLowestCost()
+        AddFeedData()
+        Dim main = MainWindow()
+        Try
+            Dim analysis = ThreeIngredients(main)
+            IO.File.Delete(IO.Path.Combine(AppPath(), "model.lp"))
+            analysis.Formulation_LP()
+            ' Soybean meal is the cheapest protein: corn 666.67 and soybean meal 333.33 give 20 % protein.
+            Assert.Equal({"666.67", "333.33", ""}, Column(analysis.lsvRawMaterial, 7))
+            Assert.Equal("1,000.00", analysis.lblSumAmount.Text)
+            Assert.Equal("10.67", analysis.lblPrice.Text)
+            Assert.Equal("20.00", analysis.lsvRequirement.Items(0).SubItems(6).Text)
+            Assert.True(IO.File.Exists(IO.Path.Combine(AppPath(), "model.lp")))
+
+            ' Fish meal's limit of 10 % as a minimum of 50 % cannot be met.
+            analysis.lsvRawMaterial.Items(2).SubItems(5).Text = "50"
+            analysis.lsvRawMaterial.Items(2).SubItems(6).Text = "10"
+            Assert.Equal("This problem is infeasible: no mix meets all the limits.", MessageOf(Sub() analysis.Formulation_LP()))
+        Finally
+            For Each child In main.MdiChildren
+                child.Dispose()
+            Next
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AutoFormulationWithTheOwnSimplexMeetsTheSuggestedValues()
+        AddFeedData()
+        TestDb.Execute("UPDATE ReqNut SET Ana_Value = Min_Value")
+        Dim main = MainWindow()
+        Try
+            Dim analysis = ThreeIngredients(main)
+            analysis.Formulation_Auto()
+            Assert.Equal({"666.67", "333.33", ""}, Column(analysis.lsvRawMaterial, 7))
+            Assert.Equal("20.00", analysis.lsvRequirement.Items(0).SubItems(6).Text)
+        Finally
+            For Each child In main.MdiChildren
+                child.Dispose()
+            Next
+            main.Dispose()
+        End Try
+    End Sub
 End Class
