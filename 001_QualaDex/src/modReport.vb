@@ -209,9 +209,12 @@ Module modReport
         ' With no ingredient rows nothing is inserted and False is returned.
         If IngNum <> 0 Then
             For i = 0 To IngNum - 1
-                ' Ingredient row i and nutrient row i share one report line, matched by position,
-                ' so RptAnaNut must hold at least IngNum rows.
-                NutName = CStr(ds.Tables("RptAnaNut").Rows(i)("NutName")) & "(" & CStr(ds.Tables("RptAnaNut").Rows(i)("UnitName")) & ")"
+                ' Ingredient row i and nutrient row i share one report line, matched by position. A
+                ' formula with more ingredients than nutrients leaves the nutrient half of the
+                ' later rows empty.
+                Dim NutRow As DataRow = Nothing
+                If i < NutNum Then NutRow = ds.Tables("RptAnaNut").Rows(i)
+                If NutRow Is Nothing Then NutName = "" Else NutName = CStr(NutRow("NutName")) & "(" & CStr(NutRow("UnitName")) & ")"
                 ' Three arrays of 12, 5 and 9 pieces are concatenated into one INSERT.
                 ReDim strVal(11)
                 ReDim strTemp1(4)
@@ -242,13 +245,13 @@ Module modReport
                     .SetValue(", '", 1)
                     .SetValue(SqlText(NutName), 2)
                     .SetValue("', ", 3)
-                    .SetValue(CStr(DBUtil.Null_Single(ds.Tables("RptAnaNut").Rows(i)("MinNut"), -1)), 4)
+                    .SetValue(CStr(DBUtil.Null_Single(If(NutRow Is Nothing, Nothing, NutRow("MinNut")), -1)), 4)
                     .SetValue(", ", 5)
-                    .SetValue(CStr(DBUtil.Null_Single(ds.Tables("RptAnaNut").Rows(i)("MaxNut"), -1)), 6)
+                    .SetValue(CStr(DBUtil.Null_Single(If(NutRow Is Nothing, Nothing, NutRow("MaxNut")), -1)), 6)
                     .SetValue(", ", 7)
-                    .SetValue(CStr(DBUtil.Null_Single(ds.Tables("RptAnaNut").Rows(i)("CalNut"), -1)), 8)
+                    .SetValue(CStr(DBUtil.Null_Single(If(NutRow Is Nothing, Nothing, NutRow("CalNut")), -1)), 8)
                     .SetValue(", ", 9)
-                    .SetValue(CStr(DBUtil.Null_Single(ds.Tables("RptAnaNut").Rows(i)("DiffNut"), -1)), 10)
+                    .SetValue(CStr(DBUtil.Null_Single(If(NutRow Is Nothing, Nothing, NutRow("DiffNut")), -1)), 10)
                     .SetValue(")", 11)
                 End With
                 strSQL = String.Concat(strVal)

@@ -233,8 +233,10 @@ Namespace Global.System.Data.OleDb
                     Dim schema As DataTable = reader.GetSchemaTable()
                     For i As Integer = 0 To reader.FieldCount - 1
                         Dim name As String = names(i)
-                        ' Jet qualifies a name that two tables of a join share: Nutrient.ID, Unit.ID.
-                        If names.FindAll(Function(n) String.Equals(n, names(i), StringComparison.OrdinalIgnoreCase)).Count > 1 Then
+                        ' Jet qualifies a table's column whose name another column of a join shares:
+                        ' Nutrient.ID, Unit.ID. A name given with AS stays as it is.
+                        If names.FindAll(Function(n) String.Equals(n, names(i), StringComparison.OrdinalIgnoreCase)).Count > 1 AndAlso
+                           String.Equals(schema.Rows(i)("BaseColumnName").ToString(), name, StringComparison.OrdinalIgnoreCase) Then
                             name = schema.Rows(i)("BaseTableName").ToString() & "." & name
                         End If
                         Dim type As Type = reader.GetFieldType(i)
