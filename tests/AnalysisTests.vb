@@ -14,6 +14,8 @@ Public Class AnalysisTests
         TestDb.Execute("INSERT INTO IngNut (IngID, OrderID, NutID, NutValue) VALUES " &
                        "(1, 1, 1, 8), (1, 2, 2, 3300), (2, 1, 1, 44), (2, 2, 2, 2400), (3, 1, 1, 60), (3, 2, 2, 2800)")
         TestDb.Execute("INSERT INTO Requirement (ID, Name) VALUES (1, 'Broiler starter')")
+        TestDb.Execute("UPDATE Ingredient SET Description = '', CreatedOn = ?, UpdatedOn = ?", Now, Now)
+        TestDb.Execute("UPDATE Requirement SET Description = '', CreatedOn = ?, UpdatedOn = ?", Now, Now)
         TestDb.Execute("INSERT INTO ReqNut (ReqID, OrderID, NutID, Min_Value, Max_Value) VALUES (1, 1, 1, 20, 24), (1, 2, 2, 2900, 3100)")
         TestDb.Execute("INSERT INTO Equation (ID, Name, Formula) VALUES (1, 'Energy per protein', '[N:2] / [N:1]')")
         TestDb.Execute("INSERT INTO RequirementEquation (ReqID, EqID, DefaultValue) VALUES (1, 1, 140)")

@@ -121,6 +121,7 @@ Partial Public Class frmExportData
             ' Processes pending window messages so the list and buttons repaint before the status
             ' form appears.
             Windows.Forms.Application.DoEvents()
+            IO.Directory.CreateDirectory(ExportedPath)
 
             fStatus = New frmStatus
             fStatus.Message = MyResMgr.GetString("MsgExportData")
@@ -206,6 +207,7 @@ Partial Public Class frmExportData
             Dim dbCmd As String
             Dim Xitem As ListViewItem
             Windows.Forms.Application.DoEvents()
+            IO.Directory.CreateDirectory(ExportedPath)
             fStatus = New frmStatus
             fStatus.Message = MyResMgr.GetString("MsgExportData")
             fStatus.Type = QualaDex.frmStatus.StatusType.Scan

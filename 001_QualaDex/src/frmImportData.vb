@@ -144,7 +144,7 @@ Partial Public Class frmImportData
                 ImportIngredientDS.ReadXml(ImportPath & ImportIngredientFileName)
                 Dim IngredientID As String = ""
                 If ImportIngredientDS.Tables.Contains("IngredientData") Then
-                    frmDataStatus.Message = MyResMgr.GetString("MsgImportingIngredient") & ImportIngredientDS.Tables("IngredientData").Rows(0).Item("Name")
+                    frmDataStatus.Message = String.Format(MyResMgr.GetString("MsgImportingIngredient"), ImportIngredientDS.Tables("IngredientData").Rows(0).Item("Name"))
                     If ContinueRadioButton.Checked Then
                         ' A new ID is generated per file, so every file in the batch gets a
                         ' different one. With FileIDRadioButton checked the ID stored in the file
@@ -219,7 +219,7 @@ Partial Public Class frmImportData
                 ImportRequirementDS.ReadXml(ImportPath & ImportRequirementFileName)
                 Dim RequirementID As String = ""
                 If ImportRequirementDS.Tables.Contains("RequirementData") Then
-                    frmDataStatus.Message = MyResMgr.GetString("MsgImportingRequirement") & ImportRequirementDS.Tables("RequirementData").Rows(0).Item("Name")
+                    frmDataStatus.Message = String.Format(MyResMgr.GetString("MsgImportingRequirement"), ImportRequirementDS.Tables("RequirementData").Rows(0).Item("Name"))
                     If ContinueRadioButton.Checked Then
                         RequirementID = AutoGenID("Requirement").ToString
                     End If
@@ -338,7 +338,8 @@ Partial Public Class frmImportData
             SearchType = "*.FMR"
         End If
 
-        ' The import folder must exist, because GetFiles throws when it does not.
+        ' The import folder is made on first use, because GetFiles throws when it does not exist.
+        di.Create()
         aryFi = di.GetFiles(SearchType)
 
         For Each fi In aryFi

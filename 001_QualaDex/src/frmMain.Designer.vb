@@ -16,6 +16,10 @@ Partial Class frmMain
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLanguage As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuBackup As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRestore As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExport As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuImport As System.Windows.Forms.MenuItem
     Friend WithEvents mnuCompact As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLicense As System.Windows.Forms.MenuItem
@@ -46,6 +50,10 @@ Partial Class frmMain
         Me.mnuExit = New System.Windows.Forms.MenuItem()
         Me.mnuTools = New System.Windows.Forms.MenuItem()
         Me.mnuLanguage = New System.Windows.Forms.MenuItem()
+        Me.mnuBackup = New System.Windows.Forms.MenuItem()
+        Me.mnuRestore = New System.Windows.Forms.MenuItem()
+        Me.mnuExport = New System.Windows.Forms.MenuItem()
+        Me.mnuImport = New System.Windows.Forms.MenuItem()
         Me.mnuCompact = New System.Windows.Forms.MenuItem()
         Me.mnuHelp = New System.Windows.Forms.MenuItem()
         Me.mnuLicense = New System.Windows.Forms.MenuItem()
@@ -177,17 +185,37 @@ Partial Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 3
-        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions, Me.mnuCompact, Me.mnuLanguage})
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions, Me.mnuBackup, Me.mnuRestore, Me.mnuExport, Me.mnuImport, Me.mnuCompact, Me.mnuLanguage})
         Me.mnuTools.Text = "&Tools"
+        '
+        'mnuBackup
+        '
+        Me.mnuBackup.Index = 1
+        Me.mnuBackup.Text = "&Backup..."
+        '
+        'mnuRestore
+        '
+        Me.mnuRestore.Index = 2
+        Me.mnuRestore.Text = "&Restore..."
+        '
+        'mnuExport
+        '
+        Me.mnuExport.Index = 3
+        Me.mnuExport.Text = "&Export..."
+        '
+        'mnuImport
+        '
+        Me.mnuImport.Index = 4
+        Me.mnuImport.Text = "&Import..."
         '
         'mnuCompact
         '
-        Me.mnuCompact.Index = 1
+        Me.mnuCompact.Index = 5
         Me.mnuCompact.Text = "&Compact and repair database"
         '
         'mnuLanguage
         '
-        Me.mnuLanguage.Index = 2
+        Me.mnuLanguage.Index = 6
         Me.mnuLanguage.Text = "&Language..."
         '
         'mnuHelp

@@ -96,6 +96,26 @@ Public Class frmMain
         fReqEquation.ShowDialog(Me)
     End Sub
 
+    Private Sub mnuBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBackup.Click
+        Dim fBackup As New frmBackup
+        fBackup.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRestore.Click
+        Dim fRestore As New frmRestore
+        fRestore.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExport.Click
+        Dim fExport As New frmExportData
+        fExport.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImport.Click
+        Dim fImport As New frmImportData
+        fImport.ShowDialog(Me)
+    End Sub
+
     Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub
