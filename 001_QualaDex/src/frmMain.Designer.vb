@@ -20,6 +20,7 @@ Partial Class frmMain
     Friend WithEvents mnuRestore As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExport As System.Windows.Forms.MenuItem
     Friend WithEvents mnuImport As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPreferences As System.Windows.Forms.MenuItem
     Friend WithEvents mnuCompact As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLicense As System.Windows.Forms.MenuItem
@@ -54,6 +55,7 @@ Partial Class frmMain
         Me.mnuRestore = New System.Windows.Forms.MenuItem()
         Me.mnuExport = New System.Windows.Forms.MenuItem()
         Me.mnuImport = New System.Windows.Forms.MenuItem()
+        Me.mnuPreferences = New System.Windows.Forms.MenuItem()
         Me.mnuCompact = New System.Windows.Forms.MenuItem()
         Me.mnuHelp = New System.Windows.Forms.MenuItem()
         Me.mnuLicense = New System.Windows.Forms.MenuItem()
@@ -185,7 +187,7 @@ Partial Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 3
-        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions, Me.mnuBackup, Me.mnuRestore, Me.mnuExport, Me.mnuImport, Me.mnuCompact, Me.mnuLanguage})
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions, Me.mnuBackup, Me.mnuRestore, Me.mnuExport, Me.mnuImport, Me.mnuCompact, Me.mnuLanguage, Me.mnuPreferences})
         Me.mnuTools.Text = "&Tools"
         '
         'mnuBackup
@@ -217,6 +219,11 @@ Partial Class frmMain
         '
         Me.mnuLanguage.Index = 6
         Me.mnuLanguage.Text = "&Language..."
+        '
+        'mnuPreferences
+        '
+        Me.mnuPreferences.Index = 7
+        Me.mnuPreferences.Text = "&Preferences..."
         '
         'mnuHelp
         '

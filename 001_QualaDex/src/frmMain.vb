@@ -116,6 +116,11 @@ Public Class frmMain
         fImport.ShowDialog(Me)
     End Sub
 
+    Private Sub mnuPreferences_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPreferences.Click
+        Dim fPreferences As New frmPreferences
+        fPreferences.ShowDialog(Me)
+    End Sub
+
     Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub
