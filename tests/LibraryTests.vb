@@ -7,21 +7,18 @@ Public Class LibraryTests
     <Fact>
     Public Sub MoveButtonsLaysButtonsOutLeftToRightThenTopToBottom()
         Dim bar As New ImageButtonbar()
-        bar.ButtonWidth = 25
-        bar.ButtonHeight = 20
-        bar.ButtonSpacing = 3
         Dim first As New ImageButton(), second As New ImageButton(), third As New ImageButton()
         bar.AddButton(first)
         bar.AddButton(second)
         bar.AddButton(third)
         Assert.Equal({3, 31, 59}, {first.Left, second.Left, third.Left})
         Assert.Equal({3, 3, 3}, {first.Top, second.Top, third.Top})
-        Assert.Equal(New Size(25, 20), third.Size)
+        Assert.Equal(New Size(25, 25), third.Size)
 
         bar.ButtonAlign = ImageButtonbar.ButtonAligns.Top_To_Botton
         bar.RemoveButton(second)
         Assert.Equal({3, 3}, {first.Left, third.Left})
-        Assert.Equal({3, 26}, {first.Top, third.Top})
+        Assert.Equal({3, 31}, {first.Top, third.Top})
     End Sub
 
     <Fact>

@@ -11,9 +11,9 @@ Public Class ImageButtonbar
         Top_To_Botton = 1
     End Enum
 
-    Private m_ButtonSpacing As Integer
-    Private m_ButtonWidth As Integer
-    Private m_ButtonHeight As Integer
+    Private m_ButtonSpacing As Integer = 3
+    Private m_ButtonWidth As Integer = 25
+    Private m_ButtonHeight As Integer = 25
     Private m_ButtonAlign As ButtonAligns
 
     Public Sub New()
