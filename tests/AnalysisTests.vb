@@ -117,10 +117,7 @@ Public Class AnalysisTests
             Assert.Equal({"Corn", "Soybean meal", "Fish meal"}, Column(analysis.lsvRawMaterial, 2))
             Assert.Equal("900.00", analysis.lblSumAmount.Text)
         Finally
-            For Each child In main.MdiChildren
-                child.Dispose()
-            Next
-            main.Dispose()
+            CloseMain(main)
         End Try
     End Sub
 
@@ -153,10 +150,7 @@ Public Class AnalysisTests
             analysis.lsvRawMaterial.Items(2).SubItems(6).Text = "10"
             Assert.Equal("This problem is infeasible: no mix meets all the limits.", MessageOf(Sub() analysis.Formulation_LP()))
         Finally
-            For Each child In main.MdiChildren
-                child.Dispose()
-            Next
-            main.Dispose()
+            CloseMain(main)
         End Try
     End Sub
 
@@ -171,10 +165,7 @@ Public Class AnalysisTests
             Assert.Equal({"666.67", "333.33", ""}, Column(analysis.lsvRawMaterial, 7))
             Assert.Equal("20.00", analysis.lsvRequirement.Items(0).SubItems(6).Text)
         Finally
-            For Each child In main.MdiChildren
-                child.Dispose()
-            Next
-            main.Dispose()
+            CloseMain(main)
         End Try
     End Sub
 End Class

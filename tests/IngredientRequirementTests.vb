@@ -106,6 +106,12 @@ Public Class IngredientRequirementTests
         Answer(DialogResult.Yes)
         MessageOf(Sub() form.cmdAdd.PerformClick())
         Assert.Equal("1", form.txtNutrientID.Text)
+        form.txtMin.Text = "30"
+        form.txtMax.Text = "24"
+        Dim check As New ComponentModel.CancelEventArgs
+        Dim validating = GetType(frmRequirement).GetMethod("txtMin_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.Equal("The minimum must not be greater than the maximum.", MessageOf(Sub() validating.Invoke(form, {form.txtMin, check})))
+        Assert.True(check.Cancel)
         For Each limits In {("22", "24", "23"), ("3", "5", "4")}
             form.txtMin.Text = limits.Item1
             form.txtMax.Text = limits.Item2

@@ -50,10 +50,7 @@ Public Class ReportTests
             Assert.Equal({"Corn", "Soybean meal", "Fish meal"}, Texts(report.Tables("RptFormulaDetails"), "IngName"))
             Assert.Equal({"60", "30", "10"}, Texts(report.Tables("RptFormulaDetails"), "AsFed_Percent"))
         Finally
-            For Each child In main.MdiChildren
-                child.Dispose()
-            Next
-            main.Dispose()
+            CloseMain(main)
         End Try
     End Sub
 
@@ -65,10 +62,7 @@ Public Class ReportTests
             Dim analysis = Saved(main)
             Assert.Equal("Cannot connect to the report data.", MessageOf(Sub() analysis.PrintFormula2Printer()))
         Finally
-            For Each child In main.MdiChildren
-                child.Dispose()
-            Next
-            main.Dispose()
+            CloseMain(main)
         End Try
     End Sub
 End Class

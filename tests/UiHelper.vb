@@ -110,6 +110,14 @@ Public Module UiHelper
         Return main
     End Function
 
+    ''' <summary>Throws the main window away with its child windows.</summary>
+    Public Sub CloseMain(ByVal main As Form)
+        For Each child In main.MdiChildren
+            child.Dispose()
+        Next
+        main.Dispose()
+    End Sub
+
     ''' <summary>Closes a screen that fades out on a timer, and waits until it has gone.</summary>
     Public Sub CloseFading(ByVal form As Form)
         form.Close()

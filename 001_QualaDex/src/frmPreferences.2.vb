@@ -7,9 +7,7 @@ Partial Public Class frmPreferences
     ''' <summary>Shows the saved preferences (PreferencesFileName); a missing one leaves the designer's values.</summary>
     Private Sub frmPreferences_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mAppSet = ReadPreferences()
-        Dim texts As TextBox() = {NameTextBox, AddressTextBox, ProvinceTextBox, ZipCodeTextBox, PhoneTextBox, FaxTextBox, NoteTextBox, _
-                                  DataPathTextBox, ExportPathTextBox, BackupPathTextBox, BatchSizeTextBox, DecimalNumberTextBox}
-        For Each box As TextBox In texts
+        For Each box As TextBox In TextPreferences()
             If mAppSet(box.Name) IsNot Nothing Then box.Text = mAppSet(box.Name)
         Next
         If mAppSet("DataPathTextBox") Is Nothing Then DataPathTextBox.Text = AppPath() & "\Data"
@@ -29,6 +27,12 @@ Partial Public Class frmPreferences
         AutoBackupGroupBox.Enabled = AutoBackupCheckBox.Checked
     End Sub
 
+    ''' <summary>The text boxes saved under their own names.</summary>
+    Private Function TextPreferences() As TextBox()
+        Return New TextBox() {NameTextBox, AddressTextBox, ProvinceTextBox, ZipCodeTextBox, PhoneTextBox, FaxTextBox, NoteTextBox, _
+                              DataPathTextBox, ExportPathTextBox, BackupPathTextBox, BatchSizeTextBox, DecimalNumberTextBox}
+    End Function
+
     ''' <summary>The saved preferences: an XML list of name and value pairs.</summary>
     Private Function ReadPreferences() As Specialized.NameValueCollection
         Dim values As New Specialized.NameValueCollection
@@ -44,8 +48,7 @@ Partial Public Class frmPreferences
     ''' <summary>Saves the preferences shown in PreferencesFileName and closes.</summary>
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
         mAppSet = New Specialized.NameValueCollection
-        For Each box As TextBox In {NameTextBox, AddressTextBox, ProvinceTextBox, ZipCodeTextBox, PhoneTextBox, FaxTextBox, NoteTextBox, _
-                                    DataPathTextBox, ExportPathTextBox, BackupPathTextBox, BatchSizeTextBox, DecimalNumberTextBox}
+        For Each box As TextBox In TextPreferences()
             mAppSet(box.Name) = box.Text
         Next
         mAppSet("AutoBackup") = AutoBackupCheckBox.Checked.ToString()
