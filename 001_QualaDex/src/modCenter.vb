@@ -142,11 +142,7 @@ Public Module modCenter
     ''' Scrambles Value with Key so that Decryption(…, Key) gives it back; the result is Base64 text.
     ''' </summary>
     Public Function Encryption(ByVal Value As String, ByVal Key As Integer) As String
-        Dim data() As Byte = System.Text.Encoding.UTF8.GetBytes(Value)
-        For i As Integer = 0 To data.Length - 1
-            data(i) = data(i) Xor CByte((Key * 31 + i * 7) And &HFF)
-        Next
-        Return Convert.ToBase64String(data)
+        Return Convert.ToBase64String(Scramble(System.Text.Encoding.UTF8.GetBytes(Value), Key))
     End Function
 
     ''' <summary>
@@ -159,10 +155,15 @@ Public Module modCenter
         Catch ex As FormatException
             Return String.Empty
         End Try
+        Return System.Text.Encoding.UTF8.GetString(Scramble(data, Key))
+    End Function
+
+    ''' <summary>Mixes the bytes with the key; doing it twice gives them back.</summary>
+    Private Function Scramble(ByVal data() As Byte, ByVal Key As Integer) As Byte()
         For i As Integer = 0 To data.Length - 1
             data(i) = data(i) Xor CByte((Key * 31 + i * 7) And &HFF)
         Next
-        Return System.Text.Encoding.UTF8.GetString(data)
+        Return data
     End Function
 
     ''' <summary>Scrambles a value with the fixed key the licence events and the INI markers use.</summary>
