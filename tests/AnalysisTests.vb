@@ -121,6 +121,25 @@ Public Class AnalysisTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheAnalysisToolbarStaysUntilTheLastAnalysisCloses()
+        AddFeedData()
+        Dim main = MainWindow()
+        Try
+            Dim first = NewAnalysis(main)
+            Dim second = NewAnalysis(main)
+            Assert.True(main.tlbAnalyse.Visible)
+            first.Close()
+            Application.DoEvents()
+            Assert.True(main.tlbAnalyse.Visible)
+            second.Close()
+            Application.DoEvents()
+            Assert.False(main.tlbAnalyse.Visible)
+        Finally
+            CloseMain(main)
+        End Try
+    End Sub
+
     ''' <summary>An analysis of the three feed ingredients, 400 each, against the requirement.</summary>
     Private Shared Function ThreeIngredients(ByVal main As frmMain) As frmAnalysis
         Dim analysis = NewAnalysis(main)

@@ -57,7 +57,11 @@ Partial Public Class frmAnalysis
     End Sub
 
     Private Sub frmAnalysis_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
-        If TypeOf MdiParent Is frmMain Then SetMainFormToolbar(False)
+        If Not TypeOf MdiParent Is frmMain Then Return
+        For Each child As Form In MdiParent.MdiChildren
+            If child IsNot Me AndAlso TypeOf child Is frmAnalysis Then Return
+        Next
+        SetMainFormToolbar(False)
     End Sub
 
     ''' <summary>A new requirement brings its nutrients and equations, and the figures follow.</summary>

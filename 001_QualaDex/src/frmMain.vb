@@ -10,7 +10,14 @@ Public Class frmMain
         Splash_Screen.ShowSplash(Me)
     End Sub
 
+    ' Mono never gives the mouse to a window first shown while disabled: ShowSplash disabled it in
+    ' New, so it is enabled for its first showing and disabled again until the splash goes.
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Enabled = True
+    End Sub
+
     Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        Me.Enabled = False
         Splash_Screen.MainProgramIsReady()
     End Sub
 
@@ -137,7 +144,7 @@ Public Class frmMain
         Dim db As New DBUtil
         Cursor.Current = Cursors.WaitCursor
         If db.CompactRepairAccessDB(AppPath() & "\Data\", "FeedData.FMD") Then
-            stbMain.Panels(0).Text = "The database has been compacted."
+            stbMain.Panels(0).Text = New Resources.ResourceManager("QualaDex.Message_String", GetType(frmMain).Module.Assembly).GetString("MsgCompacted")
         End If
         Cursor.Current = Cursors.Default
     End Sub
