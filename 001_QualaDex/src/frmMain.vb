@@ -11,9 +11,11 @@ Public Class frmMain
     End Sub
 
     ' Mono never gives the mouse to a window first shown while disabled: ShowSplash disabled it in
-    ' New, so it is enabled for its first showing and disabled again until the splash goes.
+    ' New, so it is enabled for its first showing and disabled again until the splash goes. It is
+    ' maximized here too: maximized before its first showing, it takes no click under Mono either.
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Enabled = True
+        Me.WindowState = FormWindowState.Maximized
     End Sub
 
     Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
