@@ -59,6 +59,31 @@ Public Class OptionNutrientTests
         CloseFading(options)
     End Sub
 
+    <Fact>
+    Public Sub AfterSavesTheRowPickedInEachGridIsShownAndEdited()
+        TestDb.Fresh()
+        Dim options = Shown(New frmOption)
+        Dim tables = {"NutType", "IngGroup", "Unit"}
+        For tab As Integer = 0 To 2
+            AddOption(options, tab, "First")
+            AddOption(options, tab, "Second")
+        Next
+        For tab As Integer = 0 To 2
+            options.tabOption.SelectedIndex = tab
+            Application.DoEvents()
+            Dim grid = {options.grdNutType, options.grdIngGroup, options.grdUnit}(tab)
+            Dim name = {options.txtNTName, options.txtIGName, options.txtUnitName}(tab)
+            grid.CurrentRowIndex = 1
+            Assert.Equal("Second", name.Text)
+            options.btnEdit.PerformClick()
+            name.Text = "Changed"
+            options.btnSave.PerformClick()
+            Assert.Equal("Changed", New DBUtil().DataLookUp(tables(tab), "Name", "ID = 2"))
+            Assert.Equal("First", New DBUtil().DataLookUp(tables(tab), "Name", "ID = 1"))
+        Next
+        CloseFading(options)
+    End Sub
+
     Private Shared Sub FillNutrient(ByVal form As frmNutrient, ByVal name As String, ByVal unit As Integer, ByVal type As Integer, ByVal calOption As Integer, ByVal isDefault As Boolean)
         form.txtName.Text = name
         form.cboUnit.SelectedValue = unit

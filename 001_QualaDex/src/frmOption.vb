@@ -94,6 +94,12 @@ Public Class frmOption
     Private Sub CreateDataSet()
         Dim strCmd As String
 
+        ' Mono's DataGrid ignores every row change once its table has been cleared and refilled
+        ' while bound, so the grids are unbound first; the Bind methods bind them again.
+        grdNutType.DataSource = Nothing
+        grdIngGroup.DataSource = Nothing
+        grdUnit.DataSource = Nothing
+
         'Nutrient Type
         With Conn
             ' State 1 is ConnectionState.Open. The connection is closed and reopened with strConn
