@@ -38,4 +38,26 @@ Public Class PreferencesTests
         Assert.True(form.AutoBackupCheckBox.Checked)
         CloseFading(form)
     End Sub
+
+    Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    <Fact>
+    Public Sub APathButtonPutsTheFolderChosenWithOkInItsBoxAndCancelLeavesIt()
+        Dim form = Shown(New frmPreferences)
+        form.PreferencesTab.SelectedTab = form.DataTabPage
+        Application.DoEvents()
+        Dim before = form.ExportPathTextBox.Text
+        CloseNextDialog(Sub() form.ExportPathButton.PerformClick())
+        Assert.Equal(before, form.ExportPathTextBox.Text)
+
+        CloseNextDialog(Sub() form.ExportPathButton.PerformClick(), Sub(dialog)
+                                                                        Dim tree = AllControls(dialog).OfType(Of TreeView)().First()
+                                                                        tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "Personal")
+                                                                        AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                                                    End Sub)
+        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Personal), form.ExportPathTextBox.Text)
+        CloseFading(form)
+    End Sub
 End Class

@@ -38,7 +38,7 @@ Public Class clsBrowseForFolder
     Private mStartLocation As FolderNameEditor.FolderBrowserFolder
     Private mDescription As String
     Private mFilename As String
-    Private dlgFolder As New FolderNameEditor.FolderBrowser
+    Private dlgFolder As New FolderBrowserDialog
 
     Public ReadOnly Property Filename() As String
         Get
@@ -121,11 +121,9 @@ Public Class clsBrowseForFolder
     Public Sub ShowDialog()
         With dlgFolder
             .Description = mDescription
-            .Style = mStyle
-            .StartLocation = mStartLocation
-            .ShowDialog()
-            ' Read after the dialog closes, whichever button closed it.
-            mFilename = .DirectoryPath
+            .RootFolder = CType(mStartLocation, Environment.SpecialFolder)
+            ' The chosen folder after OK; Cancel leaves no folder.
+            If .ShowDialog() = DialogResult.OK Then mFilename = .SelectedPath Else mFilename = ""
         End With
     End Sub
 
