@@ -13,14 +13,19 @@ Public Class DataFileTests
         Try
             Dim backups = IO.Path.Combine(Home, "Backup")
             If IO.Directory.Exists(backups) Then IO.Directory.Delete(backups, True)
-            Dim message As String = ""
+            Dim message As String = "", warning As String = "", statusLeft As Boolean = True
             CloseNextDialog(Sub() main.mnuBackup.PerformClick(),
                             Sub(f)
                                 Dim backup = CType(f, frmBackup)
+                                backup.rdbBkFileName.Checked = True
+                                warning = MessageOf(Sub() backup.btnOk.PerformClick())
+                                statusLeft = Application.OpenForms.OfType(Of frmStatus)().Any()
                                 backup.rdbBkDefault.Checked = True
                                 backup.txtDescription.Text = "Before the price change"
                                 message = MessageOf(Sub() backup.btnOk.PerformClick())
                             End Sub)
+            Assert.Equal("Please enter a backup file name.", warning)
+            Assert.False(statusLeft)
             Assert.Equal("The database has been backed up.", message)
             Assert.Single(IO.Directory.GetFiles(backups, "*.FMB"))
             Assert.Equal("Before the price change", New DBUtil().DataLookUp("BackupFiles", "Description", "ID = 1"))

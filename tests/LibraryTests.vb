@@ -33,6 +33,18 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
+    Public Sub ImageToolBarShowsTheButtonsOfItsCollection()
+        Dim bar As New ImageToolBar()
+        Dim first As New ImageToolbarButton(), second As New ImageToolbarButton()
+        bar.Buttons.Add(first)
+        bar.Buttons.Insert(0, second)
+        Assert.True(bar.Controls.Contains(first) AndAlso bar.Controls.Contains(second))
+        bar.Buttons.Remove(first)
+        Assert.False(bar.Controls.Contains(first))
+        Assert.Same(bar, second.Parent)
+    End Sub
+
+    <Fact>
     Public Sub CoolProgressbarKeepsValueWithinMaximum()
         Dim bar As New CoolProgressbar()
         bar.Maximum = 100

@@ -97,6 +97,8 @@ Public Class frmBackup
             ElseIf Me.txtBackupFileName.Text = "" Then
                 ' With the custom option chosen and no name given, the user is warned and nothing
                 ' is compressed.
+                StatusFrm.Close()
+                Cursor.Current = Cursors.Default
                 MessageBox.Show(MyResMgr.GetString("MsgBackUpFileName"), MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Me.txtBackupFileName.Focus()
                 Exit Sub

@@ -40,6 +40,14 @@ Public Class frmStatus
         End Set
     End Property
 
+    ''' <summary>
+    ''' Mono closes no form while another modal one is active, and the backup, export and import
+    ''' dialogs show this window from their modal loop: it is disposed instead, which closes it.
+    ''' </summary>
+    Public Shadows Sub Close()
+        Dispose()
+    End Sub
+
     Private Sub frmStatus_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Refresh()
     End Sub

@@ -42,5 +42,14 @@ Public Property Buttons() As ImageToolbarButtonCollection
     Private Sub ImageToolBar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
+    ''' <summary>A button added to or inserted into Buttons shows on the toolbar; a removed one leaves it.</summary>
+    Private Sub m_Buttons_ButtonAdded(ByVal vButton As ImageToolbarButton) Handles m_Buttons.ButtonAdded, m_Buttons.ButtonInserted
+        Me.Controls.Add(vButton)
+    End Sub
+
+    Private Sub m_Buttons_ButtonRemoved(ByVal vButton As ImageToolbarButton) Handles m_Buttons.ButtonRemoved
+        Me.Controls.Remove(vButton)
+    End Sub
+
 
 End Class
