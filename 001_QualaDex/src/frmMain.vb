@@ -3,6 +3,8 @@
 ''' </summary>
 Public Class frmMain
 
+    Private MyResMgr As System.Resources.ResourceManager = New Resources.ResourceManager("QualaDex.Message_String", GetType(frmMain).Module.Assembly)
+
     Public Sub New()
         MyBase.New()
         InitializeComponent()
@@ -146,7 +148,7 @@ Public Class frmMain
         Dim db As New DBUtil
         Cursor.Current = Cursors.WaitCursor
         If db.CompactRepairAccessDB(AppPath() & "\Data\", "FeedData.FMD") Then
-            stbMain.Panels(0).Text = New Resources.ResourceManager("QualaDex.Message_String", GetType(frmMain).Module.Assembly).GetString("MsgCompacted")
+            stbMain.Panels(0).Text = MyResMgr.GetString("MsgCompacted")
         End If
         Cursor.Current = Cursors.Default
     End Sub
