@@ -29,7 +29,7 @@ Public Class CRC32
         For i = 0 To 255
             dwCrc = i
             For j = 8 To 1 Step -1
-                If dwCrc = 1 Then
+                If (dwCrc And 1) Then
                     dwCrc = ((dwCrc And &HFFFFFFFE) \ 2) And &H7FFFFFFF
                     dwCrc = dwCrc Xor dwPolynomial
                 Else
