@@ -54,13 +54,13 @@ Public Class DBUtil
             fInfo.Delete()
             Return True
 
-        Catch ex As System.IO.IOException
-            ErrMsg = "เกิดความผิดพลาดระหว่างจัดการค่ะ กรุณาตรวจสอบว่าฮาร์ดดิสเต็มหรือไม่?"
+        Catch ex As System.IO.FileNotFoundException
+            ErrMsg = "หาแฟ้มข้อมูลไม่พบค่ะ กรุณาตรวจสอบด้วยค่ะ"
             MessageBox.Show(ErrMsg, "กระชับและแก้ไขข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return False
 
-        Catch ex As System.IO.FileNotFoundException
-            ErrMsg = "หาแฟ้มข้อมูลไม่พบค่ะ กรุณาตรวจสอบด้วยค่ะ"
+        Catch ex As System.IO.IOException
+            ErrMsg = "เกิดความผิดพลาดระหว่างจัดการค่ะ กรุณาตรวจสอบว่าฮาร์ดดิสเต็มหรือไม่?"
             MessageBox.Show(ErrMsg, "กระชับและแก้ไขข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return False
 
@@ -91,13 +91,13 @@ Public Class DBUtil
             fInfo.Delete()
             Return True
 
-        Catch ex As System.IO.IOException
-            ErrMsg = "เกิดความผิดพลาดระหว่างจัดการค่ะ กรุณาตรวจสอบว่าฮาร์ดดิสเต็มหรือไม่?"
+        Catch ex As System.IO.FileNotFoundException
+            ErrMsg = "หาแฟ้มข้อมูลไม่พบค่ะ กรุณาตรวจสอบด้วยค่ะ"
             MessageBox.Show(ErrMsg, "กระชับและแก้ไขข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return False
 
-        Catch ex As System.IO.FileNotFoundException
-            ErrMsg = "หาแฟ้มข้อมูลไม่พบค่ะ กรุณาตรวจสอบด้วยค่ะ"
+        Catch ex As System.IO.IOException
+            ErrMsg = "เกิดความผิดพลาดระหว่างจัดการค่ะ กรุณาตรวจสอบว่าฮาร์ดดิสเต็มหรือไม่?"
             MessageBox.Show(ErrMsg, "กระชับและแก้ไขข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return False
 
@@ -128,12 +128,14 @@ Public Class DBUtil
     Public Sub BackUp(Optional ByVal Encrypted As Boolean = False)
         Encrypting = Encrypted  'เก็บว่าให้เข้ารหัสหรือไม่
         Call Connection()
+        If Not System.IO.File.Exists(SrcFile) Then Exit Sub
         DBConnection.Open()
         Call TableBackup()
     End Sub
     Private Sub TableBackup()
         If Not System.IO.Directory.Exists(DestFile) Then
             MessageBox.Show("ไม่สามารถเข้าถึงไฟล์ข้อมูลได้ค่ะ")
+            DBConnection.Close()
             Exit Sub
         End If
         Dir = DestFile & "\Backup\" & Now.Month & "-" & Now.Day & "-" & Now.Year
@@ -188,6 +190,7 @@ Public Class DBUtil
         Dir = DestFile & "\Backup\" & dat.Month & "-" & dat.Day & "-" & dat.Year
 
         Call Me.Connection()
+        If Not System.IO.File.Exists(SrcFile) Then Exit Sub
         DBConnection.Open()
 
         Dim TblSchema As New OleDbSchemaGuid
@@ -347,6 +350,8 @@ Public Class DBUtil
             Return Result
         Catch ex As Exception
             MessageBox.Show("ไม่สามารถค้นหาข้อมูลได้ค่ะ เนื่องจาก " & ex.Message, "ข้อผิดพลาด", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            If Not DBDataReader Is Nothing Then DBDataReader.Close()
+            DBConnection.Close()
         End Try
         Return Nothing
     End Function
