@@ -109,7 +109,11 @@ Partial Public Class frmAnalysis
                     MessageBox.Show(AnaResMgr.GetString("MsgSaveNutError"), AnaResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Sql = "DELETE FROM AnaIng WHERE AnaID = " & AnalyseID
 
+                    If Conn.State <> ConnectionState.Open Then Conn.Open()
+
                     With cmd
+                        .CommandType = CommandType.Text
+                        .Parameters.Clear()
                         .CommandText = Sql
                         .ExecuteNonQuery()
                     End With
@@ -127,7 +131,11 @@ Partial Public Class frmAnalysis
                 MessageBox.Show(AnaResMgr.GetString("MsgSaveIngError"), AnaResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Sql = "DELETE FROM Analysis WHERE ID = " & AnalyseID
 
+                If Conn.State <> ConnectionState.Open Then Conn.Open()
+
                 With cmd
+                    .CommandType = CommandType.Text
+                    .Parameters.Clear()
                     .CommandText = Sql
                     .ExecuteNonQuery()
                 End With
