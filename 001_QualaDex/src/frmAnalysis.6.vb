@@ -309,6 +309,11 @@ Partial Public Class frmAnalysis
             End Select
         End If
 
+        If NumVar <> 0 Then
+            LPSolve.set_outputfile(NumVar, "")
+            LPSolve.delete_lp(NumVar)
+        End If
+
         frmSta.Close()
     End Sub
 
@@ -329,8 +334,9 @@ Partial Public Class frmAnalysis
     End Sub
 
     ''' <summary>
-    ''' Walks duals in the order Formulation_LP added rows, over every requirement in the list. j
-    ''' starts at 2 to step past the batch-total row. It assumes one row when min equals max and two
+    ''' Walks duals in the order Formulation_LP added rows, over the checked requirements, or every
+    ''' requirement when none is checked. j starts at 2 to step past the batch-total row. It counts
+    ''' no row when both bounds are 0, one row when min equals max or only one bound is set, and two
     ''' rows otherwise. Only values that round above 0 are written; other cells keep their old text.
     ''' </summary>
     Private Sub AddReqNutReducedCost(ByVal DualValue As Double())
@@ -341,10 +347,12 @@ Partial Public Class frmAnalysis
         j = 2
         lsvRequirement.Columns(8).Width = 60
         For i = 0 To RequirementNutrientCount - 1
+            If lsvRequirement.CheckedItems.Count > 0 AndAlso Not lsvRequirement.Items(i).Checked Then Continue For
             RhsMin = CheckTextValue(lsvRequirement.Items(i).SubItems(4).Text, GetType(Double), "0.0")
             RhsMax = CheckTextValue(lsvRequirement.Items(i).SubItems(5).Text, GetType(Double), "0.0")
 
-            If RhsMin = RhsMax Then
+            If RhsMin = 0 AndAlso RhsMax = 0 Then Continue For
+            If RhsMin = RhsMax OrElse RhsMin = 0 OrElse RhsMax = 0 Then
                 If Math.Round(DualValue(j), 2) > 0 Then
                     lsvRequirement.Items(i).SubItems(8).Text = DualValue(j).ToString("#,##0.00")
 
@@ -586,6 +594,7 @@ Partial Public Class frmAnalysis
             ' Empty text becomes 0 before CSng converts it.
             txtADFI.Text = "0"
         End If
+        If Not IsNumeric(txtADFI.Text) Then txtADFI.Text = "0"
         txtADFI.Text = CSng(txtADFI.Text).ToString("#,##0.00")
     End Sub
 

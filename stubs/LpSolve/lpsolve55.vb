@@ -15,6 +15,8 @@ Namespace LpSolveApi
 
         <DllImport(Library, EntryPoint:="make_lp")> Private Shared Function make_lp_native(ByVal rows As Integer, ByVal columns As Integer) As IntPtr
         End Function
+        <DllImport(Library, EntryPoint:="delete_lp")> Private Shared Sub delete_lp_native(ByVal lp As IntPtr)
+        End Sub
         <DllImport(Library, EntryPoint:="set_outputfile")> Private Shared Function set_outputfile_native(ByVal lp As IntPtr, ByVal filename As String) As <MarshalAs(UnmanagedType.U1)> Boolean
         End Function
         <DllImport(Library, EntryPoint:="set_col_name")> Private Shared Function set_col_name_native(ByVal lp As IntPtr, ByVal column As Integer, ByVal name As String) As <MarshalAs(UnmanagedType.U1)> Boolean
@@ -74,6 +76,14 @@ Namespace LpSolveApi
                 Return LpHandles(lp)
             End SyncLock
         End Function
+
+        ''' <summary>Frees the model; its number is not valid after this.</summary>
+        Public Shared Sub delete_lp(ByVal lp As Integer)
+            SyncLock LpHandles
+                delete_lp_native(LpHandles(lp))
+                LpHandles.Remove(lp)
+            End SyncLock
+        End Sub
 
         ''' <summary>Sends the print_* output to the file; an empty name sends it back to the console.</summary>
         Public Shared Function set_outputfile(ByVal lp As Integer, ByVal filename As String) As Boolean
