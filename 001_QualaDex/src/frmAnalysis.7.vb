@@ -116,6 +116,7 @@ Partial Public Class frmAnalysis
 
         Dim formSelFormula As New frmSelFormula(2)
         formSelFormula.ShowDialog(Me)
+        formSelFormula.Dispose()
         ' Marks the form as loading while the chosen formula fills the fields. If loading fails,
         ' the method returns with both flags left as they are.
         _fmInitializing = True
