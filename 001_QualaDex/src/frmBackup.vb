@@ -18,6 +18,7 @@ Public Class frmBackup
 
     Dim ToClose As Boolean = False
     Dim MyResMgr As New System.Resources.ResourceManager("QualaDex.Message_String", GetType(frmBackup).Module.Assembly)
+    Dim DefaultBackupName As String = ""
 
     ''' <summary>
     ''' The first close request is cancelled and starts the fade-out; tmrExit sets ToClose before
@@ -65,7 +66,8 @@ Public Class frmBackup
 
         ' The name is "fm_" plus year, month, day, hour and minute, so two backups in the same
         ' minute get the same name.
-        Dim MyBackup As String = BackupSourcePath & "\fm_" & Now.ToString("yyyyMMdd_HHmm") & ".FMB"
+        DefaultBackupName = "fm_" & Now.ToString("yyyyMMdd_HHmm") & ".FMB"
+        Dim MyBackup As String = BackupSourcePath & "\" & DefaultBackupName
 
         'Show Cursor and Message as well --------------------------------------------------------------
         Cursor.Current = Cursors.WaitCursor
@@ -86,9 +88,9 @@ Public Class frmBackup
         'Get Backup file if user want to use another file path ---------------------------------------
         If Me.rdbBkFileName.Checked Then
             ' A typed name is used as it is. ".FMB" is appended unless the name already ends with
-            ' it, and the check is case-sensitive.
+            ' it in any case.
             If Me.txtBackupFileName.Text <> "" Then
-                If Me.txtBackupFileName.Text.EndsWith(".FMB") Then
+                If Me.txtBackupFileName.Text.EndsWith(".FMB", System.StringComparison.OrdinalIgnoreCase) Then
                     MyBackup = Me.txtBackupFileName.Text
                 Else
                     MyBackup = Me.txtBackupFileName.Text & ".FMB"
@@ -177,8 +179,8 @@ Public Class frmBackup
     End Sub
 
     ''' <summary>
-    ''' Inserts one BackupFiles row with the next ID. The file name is rebuilt from the current time
-    ''' in the default format. Database errors are shown as a warning and not rethrown.
+    ''' Inserts one BackupFiles row with the next ID. The file name is the default name built when
+    ''' the backup started. Database errors are shown as a warning and not rethrown.
     ''' </summary>
     Private Sub Add2Table()
         Dim cnnCenter As New OleDbConnection
@@ -186,7 +188,7 @@ Public Class frmBackup
         Dim objErr As OleDbException
         Dim MyID As Long
         Dim strSQL As String
-        Dim MyFileName As String = "fm_" & Now.ToString("yyyyMMdd_HHmm") & ".FMB"
+        Dim MyFileName As String = DefaultBackupName
         Try
             'set next idcount for table BackupFiles in database Access
             MyID = AutoGenID("BackupFiles")
