@@ -77,6 +77,10 @@ Partial Public Class frmExportData
         Me.Close()
     End Sub
 
+    Private Sub frmExportData_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        ExportConnect.Close()
+    End Sub
+
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
         ' Back hides Export, and Next reloads the list from the current radio choice. So the radio
         ' read here always matches the list being exported.
@@ -176,7 +180,11 @@ Partial Public Class frmExportData
 
                     If StrTemp <> "" Then
                         Title = ExportedPath & StrTemp & ".FMI"
-                        ExportIngredientDS.WriteXml(Title)
+                        Try
+                            ExportIngredientDS.WriteXml(Title)
+                        Catch ex2 As Exception
+                            MessageBox.Show(MyResMgr.GetString("MsgError") & ex2.Message, MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                        End Try
                         fStatus.Visible = True
                     Else
                         MessageBox.Show(String.Format(MyResMgr.GetString("MsgXMLNoFileName"), Xitem.SubItems(1).Text), MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -248,7 +256,11 @@ Partial Public Class frmExportData
 
                     If StrTemp <> "" Then
                         Title = ExportedPath & StrTemp & ".FMR"
-                        ExportRequirementDS.WriteXml(Title)
+                        Try
+                            ExportRequirementDS.WriteXml(Title)
+                        Catch ex2 As Exception
+                            MessageBox.Show(MyResMgr.GetString("MsgError") & ex2.Message, MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                        End Try
                         fStatus.Visible = True
                     Else
                         MessageBox.Show(String.Format(MyResMgr.GetString("MsgXMLNoFileName"), Xitem.SubItems(1).Text), MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Information)
