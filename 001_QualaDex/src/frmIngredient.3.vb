@@ -110,7 +110,7 @@ Partial Public Class frmIngredient
                 Case Keys.Escape ' Close Form
                     Call CloseForm()
                 Case Keys.F3  ' Them moi
-                    Call AddNewData()
+                    If Me.InitOption = 0 Then Call AddNewData()
                 Case Keys.F4
                     ' Editing needs an ingredient on screen, and it is offered only when
                     ' InitOption is 0.
@@ -181,6 +181,7 @@ Partial Public Class frmIngredient
         Dim pfrmNutrient As New frmNutrient(2)
         pfrmNutrient.ShowDialog(Me)
         Me.txtNutrientValue.Focus()
+        pfrmNutrient.Dispose()
         pfrmNutrient = Nothing
     End Sub
 
@@ -348,8 +349,9 @@ Partial Public Class frmIngredient
 
             ' Nutrient rows are written after this commit, outside the transaction, on a reopened
             ' connection. If SaveNutrient fails, the ingredient row stays saved and the form stays
-            ' in Add or Edit mode.
+            ' in Edit mode, so saving again updates that row.
             pTrans.Commit()
+            If Me.ActionFlag = "Add" Then Me.ActionFlag = "Edit"
 
             If Me.SaveNutrient() Then
                 MessageBox.Show(MyResMgr.GetString("MsgSaveSuccess"), MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Information)
