@@ -284,6 +284,7 @@ Partial Public Class frmIngredient
 			EditData()
 		Else
 
+			If tvwIngredient.SelectedNode.Tag Is Nothing Then Exit Sub
 			SelectIngredient()
 
 		End If
@@ -295,9 +296,10 @@ Partial Public Class frmIngredient
 		If e.KeyCode = Keys.Enter Then
 			If InitOption = 0 Then
 				If tvwIngredient.SelectedNode.Tag Is Nothing Then Exit Sub
-				CType(lstIngredient, ListControl).SelectedValue = tvwIngredient.Tag
+				CType(lstIngredient, ListControl).SelectedValue = tvwIngredient.SelectedNode.Tag
 				EditData()
 			Else
+				If tvwIngredient.SelectedNode.Tag Is Nothing Then Exit Sub
 				SelectIngredient()
 			End If
 		End If
@@ -367,25 +369,31 @@ Partial Public Class frmIngredient
 		Dim iCmd As System.Data.OleDb.OleDbCommand
 		iCmd = IngConnect.CreateCommand()
 		Dim oTrans As System.Data.OleDb.OleDbTransaction = IngConnect.BeginTransaction
+		Try
 
-		With iCmd
-			.Connection = IngConnect
-			.Transaction = oTrans
-			.CommandType = CommandType.Text
-			.CommandText = SQLStr
-			.ExecuteNonQuery()
+			With iCmd
+				.Connection = IngConnect
+				.Transaction = oTrans
+				.CommandType = CommandType.Text
+				.CommandText = SQLStr
+				.ExecuteNonQuery()
 
-			' OLE DB matches parameters by position, not by name, so these three must stay in the
-			' order the stored query declares them. They are added only after the INSERT has run,
-			' so that statement runs without parameters.
-			.Parameters.Add("IngredientName", newIngredientName)
-			.Parameters.Add("IngredientDescription", txtNote.Text)
-			.Parameters.Add("IngredientID", newIngredientID)
+				' OLE DB matches parameters by position, not by name, so these three must stay in the
+				' order the stored query declares them. They are added only after the INSERT has run,
+				' so that statement runs without parameters.
+				.Parameters.Add("IngredientName", newIngredientName)
+				.Parameters.Add("IngredientDescription", txtNote.Text)
+				.Parameters.Add("IngredientID", newIngredientID)
 
-			.CommandType = CommandType.StoredProcedure
-			.CommandText = "QryUpdateIngredientNameDescription"
-			.ExecuteNonQuery()
-		End With
+				.CommandType = CommandType.StoredProcedure
+				.CommandText = "QryUpdateIngredientNameDescription"
+				.ExecuteNonQuery()
+			End With
+		Catch
+			oTrans.Rollback()
+			oTrans.Dispose()
+			Throw
+		End Try
 
 		' The ingredient row is committed here, before SaveNutrient runs outside the transaction.
 		' If SaveNutrient returns False, the new ingredient stays in the table and the form keeps
