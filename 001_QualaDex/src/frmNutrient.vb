@@ -233,6 +233,7 @@ Public Class frmNutrient
         If IsFind Then NutDS.Tables("Nutrients").Clear()
         NutDA = New OleDb.OleDbDataAdapter(strNutrient, NutConnect)
         NutDA.Fill(NutDS, "Nutrients")
+        IsFind = True
 
     End Sub
 
@@ -296,7 +297,7 @@ Public Class frmNutrient
         Catch ex As Exception
             MessageBox.Show(MyResMgr.GetString("MsgCannotFind") & ex.Message, MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
-        objDataReader.Close()
+        If objDataReader IsNot Nothing Then objDataReader.Close()
         objConn.Close()
         Cursor.Current = Cursors.Default
     End Sub
@@ -318,11 +319,11 @@ Public Class frmNutrient
                     SaveAddEdit()
                 End If
             Case Keys.F3
-                If ActionFlag <> "Add" And ActionFlag <> "Edit" Then
+                If InitOption = 0 And ActionFlag <> "Add" And ActionFlag <> "Edit" Then
                     AddNewData()
                 End If
             Case Keys.F4
-                If ActionFlag <> "Add" And ActionFlag <> "Edit" Then
+                If InitOption = 0 And ActionFlag <> "Add" And ActionFlag <> "Edit" Then
                     EditData()
                 End If
         End Select
