@@ -250,8 +250,8 @@ Partial Public Class frmRequirement
 
    Private Sub txtNutrientID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNutrientID.KeyPress
 
-      ' Typed input is limited to 0 to 9, since FindNutrientName converts the text with CLng.
-      If e.KeyChar < "0" OrElse e.KeyChar > "9" Then
+      ' Typed input is limited to 0 to 9 and Backspace, since FindNutrientName converts the text with CLng.
+      If (e.KeyChar < "0" OrElse e.KeyChar > "9") AndAlso e.KeyChar <> ControlChars.Back Then
          e.Handled = True
       End If
 
@@ -539,7 +539,7 @@ Partial Public Class frmRequirement
       Dim ReqReader As OleDbDataReader
       Dim i As Integer = 0
 
-      If lstRequirement.SelectedValue Is String.Empty Then
+      If lstRequirement.SelectedValue Is Nothing Then
          Exit Sub
       End If
 
@@ -590,7 +590,7 @@ Partial Public Class frmRequirement
 
       End Try
 
-      ReqReader.Close()
+      If ReqReader IsNot Nothing Then ReqReader.Close()
       ReqConnect.Close()
 
       Cursor.Current = Cursors.Default
