@@ -92,6 +92,7 @@ Partial Public Class frmRequirement
 
                 AutoAddNutrient = True
                 Find_Default_NutID()
+                AutoAddNutrient = IsFindDefaultNut
             End If
         End If
 
@@ -120,6 +121,7 @@ Partial Public Class frmRequirement
         End If
     End Sub
     Private Sub EditNutrient()
+        If lsvReqNutrient.SelectedItems.Count = 0 Then Exit Sub
 
         CommandShow(False)
         RN_ControlStatus(True)
@@ -302,6 +304,7 @@ Partial Public Class frmRequirement
         Dim intI As Integer
 
         Dim blnStatus As Boolean
+        Dim blnCopied As Boolean
 
         Dim strSQL As String
         Try
@@ -322,6 +325,8 @@ Partial Public Class frmRequirement
                 .Connection = ReqConnect
                 .ExecuteNonQuery()
             End With
+
+            blnCopied = True
 
             strSQL = "DELETE FROM ReqNut WHERE ReqID = " & CLng(lblID.Text).ToString
 
@@ -358,6 +363,17 @@ Partial Public Class frmRequirement
 
         Catch ex As Exception
             MessageBox.Show(MyResMgr.GetString("MsgSaveError") & ex.Message, MyResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            If blnCopied Then
+                strSQL = "DELETE FROM ReqNut WHERE ReqID = " & CLng(lblID.Text).ToString
+
+                With cmdSave
+                    .CommandType = CommandType.Text
+                    .CommandText = strSQL
+                    .Connection = ReqConnect
+                    .ExecuteNonQuery()
+                End With
+            End If
 
             strSQL = "INSERT INTO ReqNut SELECT * FROM ReqNut_Temp"
 
