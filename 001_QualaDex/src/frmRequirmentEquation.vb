@@ -186,7 +186,7 @@ Public Class frmRequirmentEquation
         Dim sqlCommand As New OleDbCommand
         Try
             ' An empty value box stores 0 as the default value.
-            sqlString = "INSERT INTO RequirementEquation (ReqID, EqID, DefaultValue, IsVisible) VALUES (" & CStr(CLng(cboRequirement.SelectedValue)) & ", " & CStr(CLng(cboEquation.SelectedValue)) & ", " & CStr(CSng(IIf(txtValue.Text = "", "0", txtValue.Text))) & ", " & True & ")"
+            sqlString = "INSERT INTO RequirementEquation (ReqID, EqID, DefaultValue, IsVisible) VALUES (" & CStr(CLng(cboRequirement.SelectedValue)) & ", " & CStr(CLng(cboEquation.SelectedValue)) & ", " & CSng(IIf(txtValue.Text = "", "0", txtValue.Text)).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & True & ")"
             With myConnect
                 If .State = ConnectionState.Open Then
                     .Close()
