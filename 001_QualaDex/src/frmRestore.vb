@@ -69,9 +69,9 @@ Partial Public Class frmRestore
         If MessageBox.Show(MsgStr, MyResMgr.GetString("MsgCaption"), MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.No Then Exit Sub
         If Me.rdbSelectedRestore.Checked Then
             If Me.txtRestoreFileName.Text <> "" Then
-                ' EndsWith is case-sensitive here, so a name ending in lower-case ".fmb" gets
-                ' ".FMB" appended.
-                If Me.txtRestoreFileName.Text.EndsWith(".FMB") Then
+                ' EndsWith ignores case here, so a name ending in lower-case ".fmb" is used
+                ' as it stands.
+                If Me.txtRestoreFileName.Text.EndsWith(".FMB", System.StringComparison.OrdinalIgnoreCase) Then
                     ZipFileName = Me.txtRestoreFileName.Text
                 Else
                     ZipFileName = Me.txtRestoreFileName.Text & ".FMB"
