@@ -85,8 +85,8 @@ Module modSimplex
                 Next
             End If
             If MinObjectiveRow <> 0 Then
-                ' Ratios of 32767 or more are never selected.
-                MinRatio = 32767.0
+                ' Any finite ratio can be selected.
+                MinRatio = Double.MaxValue
                 For a As Integer = 1 To LP.Row - 1
                     If MatrixValue(a, MinObjectiveRow) > 0 Then
                         ' Example: right-hand side 12 over entry 4 gives ratio 3.
