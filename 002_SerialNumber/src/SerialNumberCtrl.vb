@@ -123,11 +123,12 @@ Partial Public Class SerialNumberCtrl
     ''' rewrites every box's text from m_Serial.
     ''' </summary>
     Private Sub UpdateSerial()
-        txtSerial1.Text = m_Serial(0)
-        txtSerial2.Text = m_Serial(1)
-        txtSerial3.Text = m_Serial(2)
-        txtSerial4.Text = m_Serial(3)
-        txtSerial5.Text = m_Serial(4)
+        Dim Parts() As String = CType(m_Serial.Clone(), String())
+        txtSerial1.Text = Parts(0)
+        txtSerial2.Text = Parts(1)
+        txtSerial3.Text = Parts(2)
+        txtSerial4.Text = Parts(3)
+        txtSerial5.Text = Parts(4)
 
         Select Case m_Boxes
             Case BoxesEnum.One
@@ -327,6 +328,10 @@ Partial Public Class SerialNumberCtrl
         UpdateSerial()
     End Sub
 
+    Private Sub ResetRead_Only()
+        ResetReadOnly()
+    End Sub
+
     <DescriptionAttribute("Text alignment for each serial box.") _
     , CategoryAttribute("Appearance")> _
     Property TextAlign() As HorizontalAlignment
@@ -464,6 +469,7 @@ Partial Public Class SerialNumberCtrl
     End Property
 
     Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
+        MyBase.OnSizeChanged(e)
         UpdateSerial()
     End Sub
 
