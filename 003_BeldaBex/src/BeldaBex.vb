@@ -216,7 +216,7 @@ Public Class MultiChannelSound
         List.Insert(index, vSoundPlayer)
     End Sub
 
-    Public Sub Remove(ByVal vSoundPlayer As VSToolbarButton)
+    Public Sub Remove(ByVal vSoundPlayer As SoundPlayer)
         List.Remove(vSoundPlayer)
     End Sub
 
