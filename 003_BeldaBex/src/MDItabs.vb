@@ -47,9 +47,8 @@ Public Class MDItabs
         cTab.Text = sCaption
         cTab.Tag = mForm
 
-        ' The tab is dropped on Closing, before the form is gone; if another handler cancels the
-        ' close, the tab is already removed.
-        AddHandler mForm.Closing, AddressOf MDIClose
+        ' The tab is dropped on FormClosed, once the close can no longer be cancelled.
+        AddHandler mForm.FormClosed, AddressOf MDIClosed
 
         TabPages.Add(cTab)
 
@@ -60,6 +59,11 @@ Public Class MDItabs
         End If
     End Sub
     Private Sub MDIClose(sender As Object, e As System.ComponentModel.CancelEventArgs)
+
+        RemovePage(CType(sender, Form))
+
+    End Sub
+    Private Sub MDIClosed(sender As Object, e As FormClosedEventArgs)
 
         RemovePage(CType(sender, Form))
 
@@ -86,8 +90,8 @@ Public Class MDItabs
         For inx = TabCount - 1 To 0 Step -1
             tPage = TabPages.Item(inx)
             mvForm = CType(tPage.Tag, Form)
-            ' Pages are matched by window handle; every Tag must be a Form.
-            If mvForm.Handle.ToString = mForm.Handle.ToString Then
+            ' Pages are matched by form, as a closed form has no window; every Tag must be a Form.
+            If mvForm Is mForm Then
                 TabPages.Remove(tPage)
             End If
         Next
@@ -122,6 +126,7 @@ Public Class MDItabs
         ' Removing the last page raises this event with no page selected, so there is nothing to
         ' bring forward.
         If TabCount = 0 Then Exit Sub
+        If m_AutoActivate = False Then Exit Sub
 
         cTab = TabPages(SelectedIndex)
         mForm = CType(cTab.Tag, Form)
