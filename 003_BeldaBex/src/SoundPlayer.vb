@@ -11,7 +11,7 @@ Public Class SoundPlayer
     Private Const WS_CHILD As Integer = &H40000000
     Private Declare Function mciGetErrorString Lib "winmm.dll" Alias "mciGetErrorStringA" (ByVal dwError As Integer, ByVal lpstrBuffer As String, ByVal uLength As Integer) As Integer
     Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (ByVal lpstrCommand As String, ByVal lpstrReturnString As String, ByVal uReturnLength As Integer, ByVal hwndCallback As Integer) As Integer
-    Private Declare Function GetShortPathName Lib "kernel32" Alias "GetShortPathNameA" (ByVal lpszLongPath As String, ByVal lpszShortPath As String, ByVal cchBuffer As Long) As Integer
+    Private Declare Function GetShortPathName Lib "kernel32" Alias "GetShortPathNameA" (ByVal lpszLongPath As String, ByVal lpszShortPath As String, ByVal cchBuffer As Integer) As Integer
 #End Region
 
 #Region " VARIABLES "
@@ -242,21 +242,21 @@ Public Class SoundPlayer
             RaiseEvent MCIError("No file to set volume on")
             Return
         End If
-        SendMCICommand("setaudio " & m_Alias & " left Volume to " & CStr(m_LVolume), "", True)
+        SendMCICommand("setaudio " & m_Alias & " left Volume to " & CStr(m_LVolume * 10), "", True)
     End Sub
     Public Sub SetVolumeRightChannel()
         If m_Filename.Length = 0 Then
             RaiseEvent MCIError("No file to set volume on")
             Return
         End If
-        SendMCICommand("setaudio " & m_Alias & " right Volume to " & CStr(m_RVolume), "", True)
+        SendMCICommand("setaudio " & m_Alias & " right Volume to " & CStr(m_RVolume * 10), "", True)
     End Sub
     Private Sub SetSpeed()
         If m_Filename.Length = 0 Then
             RaiseEvent MCIError("No file to set framerate on")
             Return
         End If
-        SendMCICommand("set " & m_Alias & " speed " & CStr(m_Speed), "", True)
+        SendMCICommand("set " & m_Alias & " speed " & CStr(m_Speed * 10), "", True)
     End Sub
     Private Function GetDosPath(ByVal LongPath As String) As String
         Dim lSize As Integer = LongPath.Length + 1
@@ -282,6 +282,7 @@ Public Class SoundPlayer
     Public Sub CloseAllFiles()
         ITimer.Enabled = False
         SendMCICommand("Close All", "", False)
+        m_FileOpen = False
         RaiseEvent SoundClosed(m_Alias)
     End Sub
     Public Sub OpenFile()
@@ -292,7 +293,12 @@ Public Class SoundPlayer
         ' string.
         Dim Cmd As String = ("open " _
                     + (GetDosPath(m_Filename) + (" type MPEGVideo alias " + m_Alias)))
-        SendMCICommand(Cmd, "", True)
+        Dim lOpenErr As Integer = mciSendString(Cmd, CStr(0&), 0, 0)
+        Dim sOpenErr As String = getMCIError(lOpenErr)
+        If sOpenErr.Length > 0 Then
+            RaiseEvent MCIError(sOpenErr)
+            Return
+        End If
         getTotalFrames()
         GetPosition()
         m_FileOpen = True
@@ -392,7 +398,7 @@ Public Class SoundPlayer
         ' it afterwards.
         m_LVolume = m_Volume
         m_RVolume = m_Volume
-        SendMCICommand("setaudio " & m_Alias & " Volume to " & CStr(m_Volume), "", True)
+        SendMCICommand("setaudio " & m_Alias & " Volume to " & CStr(m_Volume * 10), "", True)
     End Sub
 
 #End Region
