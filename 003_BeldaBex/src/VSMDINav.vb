@@ -120,7 +120,7 @@ Public Class VSMDINav
 
         ' Activating a form highlights its tab; closing it removes the tab.
         AddHandler mForm.Activated, AddressOf MDIActive
-        AddHandler mForm.Closing, AddressOf MDIClose
+        AddHandler mForm.Closed, AddressOf MDIClosed
 
         m_Panel.Controls.Add(cTab)
         ' Keeps the newest tab last in m_Panel.Controls; getlabelRect takes its position from the
@@ -140,8 +140,9 @@ Public Class VSMDINav
         For inx = m_Panel.Controls.Count - 1 To 0 Step -1
             If TypeOf (m_Panel.Controls.Item(inx)) Is VSMDINavPage Then
                 cTab = CType(m_Panel.Controls.Item(inx), VSMDINavPage)
-                If cTab.AttachedForm.Handle.ToString = mForm.Handle.ToString Then
+                If cTab.AttachedForm Is mForm Then
                     m_Panel.Controls.Remove(cTab)
+                    cTab.Dispose()
 
                 End If
             End If
@@ -187,6 +188,9 @@ Public Class VSMDINav
         SelectPage(CType(sender, Form))
     End Sub
     Private Sub MDIClose(sender As Object, e As System.ComponentModel.CancelEventArgs)
+        RemovePage(CType(sender, Form))
+    End Sub
+    Private Sub MDIClosed(sender As Object, e As System.EventArgs)
         RemovePage(CType(sender, Form))
     End Sub
     Private Sub checkAutohide()
@@ -264,8 +268,10 @@ Public Class VSMDINav
         Dim pathRect As Rectangle
         pathRect = New Rectangle(0, Me.Height - m_BottomPadd, Me.Width, Me.Height)
 
-        e.Graphics.FillRectangle(New SolidBrush(m_OffColor), e.ClipRectangle)
-        e.Graphics.FillRectangle(New SolidBrush(m_OnColor), pathRect)
+        Using offBrush As New SolidBrush(m_OffColor), onBrush As New SolidBrush(m_OnColor)
+            e.Graphics.FillRectangle(offBrush, e.ClipRectangle)
+            e.Graphics.FillRectangle(onBrush, pathRect)
+        End Using
     End Sub
 
     Private Sub VSMDINav_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
