@@ -99,7 +99,9 @@ Public Class VSMDINavPage
             bColor = m_OffColor
         End If
 
-        e.Graphics.FillRectangle(New SolidBrush(bColor), pathRect)
+        Using bgBrush As New SolidBrush(bColor)
+            e.Graphics.FillRectangle(bgBrush, pathRect)
+        End Using
 
         'Change font style based on value of m_Selected
         If m_Selected Then
@@ -115,7 +117,9 @@ Public Class VSMDINavPage
         End If
 
         ' A 3-pixel pen centred on x = Width, so only part of the line falls inside the tab.
-        e.Graphics.DrawLine(New System.Drawing.Pen(bColor, 3), Me.Width, pathRect.Top, Me.Width, pathRect.Height - 1)
+        Using edgePen As New System.Drawing.Pen(bColor, 3)
+            e.Graphics.DrawLine(edgePen, Me.Width, pathRect.Top, Me.Width, pathRect.Height - 1)
+        End Using
 
         If Me.Text.Length > 0 Then
             ' Centred using the host font's regular size even when drawing bold, e.g. width 63 and
@@ -125,11 +129,13 @@ Public Class VSMDINavPage
             x = CInt(x - textSize.Width / 2)
             y = CInt(Me.Height / 2)
             y = CInt(y - textSize.Height / 2)
-            If m_Selected = True Then
-                e.Graphics.DrawString(Me.Text, fFont, New SolidBrush(bleftColor), x - 3, y)
-            Else
-                e.Graphics.DrawString(Me.Text, fFont, New SolidBrush(bleftColor), x, y)
-            End If
+            Using textBrush As New SolidBrush(bleftColor)
+                If m_Selected = True Then
+                    e.Graphics.DrawString(Me.Text, fFont, textBrush, x - 3, y)
+                Else
+                    e.Graphics.DrawString(Me.Text, fFont, textBrush, x, y)
+                End If
+            End Using
 
         End If
         fFont.Dispose()
@@ -154,7 +160,10 @@ Public Class VSMDINavPage
         cGraphic = cOldPage.CreateGraphics
 
         pathRect = New Rectangle(0, 3, cOldPage.Width, cOldPage.Height)
-        cGraphic.DrawLine(New System.Drawing.Pen(m_OffColor, 3), Me.Width, pathRect.Top, Me.Width, pathRect.Height - 1)
+        Using clearPen As New System.Drawing.Pen(m_OffColor, 3)
+            cGraphic.DrawLine(clearPen, cOldPage.Width, pathRect.Top, cOldPage.Width, pathRect.Height - 1)
+        End Using
+        cGraphic.Dispose()
 
     End Sub
 
