@@ -196,11 +196,19 @@ Partial Public Class VSToolbar
             If m_FillStyle = cFillStyle.None Then
                 Return
             End If
-            If m_FillStyle = cFillStyle.Solid Then e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), rArea)
-            ' The gradient brush is sized to the clip rectangle, so the gradient runs across the
-            ' invalidated area and not the whole control. Any exception from the brush or the fill
+            If m_FillStyle = cFillStyle.Solid Then
+                Using SB As New SolidBrush(Me.BackColor)
+                    e.Graphics.FillRectangle(SB, rArea)
+                End Using
+            End If
+            ' The gradient brush is sized to the whole control area, so the gradient runs across the
+            ' whole control whatever area was invalidated. Any exception from the brush or the fill
             ' is swallowed, and the background is then left unpainted.
-            If m_FillStyle = cFillStyle.Gradient Then e.Graphics.FillRectangle(New System.Drawing.Drawing2D.LinearGradientBrush(e.ClipRectangle, m_FillColor1, m_FillColor2, m_GradientSyle), rArea)
+            If m_FillStyle = cFillStyle.Gradient Then
+                Using GB As New System.Drawing.Drawing2D.LinearGradientBrush(rArea, m_FillColor1, m_FillColor2, m_GradientSyle)
+                    e.Graphics.FillRectangle(GB, rArea)
+                End Using
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -231,7 +239,9 @@ Partial Public Class VSToolbar
                 Case VSToolbarButton.eMouseState.MouseOver
                     cColor = cButton.BackMouseOverColor
             End Select
-            G.FillRectangle(New SolidBrush(cColor), cButton.GetRect())
+            Using SB As New SolidBrush(cColor)
+                G.FillRectangle(SB, cButton.GetRect())
+            End Using
         End If
     End Sub
 
@@ -263,31 +273,43 @@ Partial Public Class VSToolbar
             End Select
             Select Case cButton.BorderStyle
                 Case VSToolbarButton.eBorderStyle.Solid
-                    G.DrawRectangle(New Pen(cColor), cButton.GetRect())
+                    Using P As New Pen(cColor)
+                        G.DrawRectangle(P, cButton.GetRect())
+                    End Using
                 Case VSToolbarButton.eBorderStyle.Flat
                     ' A BorderSize of 0 skips Flat borders completely, including the plain
                     ' rectangle drawn for NoMouse.
                     If cButton.BorderSize <> 0 Then
                         ' With no mouse, a Flat border is a 1-pixel rectangle. Hover and press
                         ' draw each side in its own colour, BorderSize wide.
-                        If cButton.MouseState = VSToolbarButton.eMouseState.NoMouse Then G.DrawRectangle(New Pen(cColor), cButton.GetRect())
+                        If cButton.MouseState = VSToolbarButton.eMouseState.NoMouse Then
+                            Using P As New Pen(cColor)
+                                G.DrawRectangle(P, cButton.GetRect())
+                            End Using
+                        End If
                         If cButton.MouseState = VSToolbarButton.eMouseState.MouseOver Then
-                            G.DrawLine(New Pen(cButton.BorderLeftColor, cButton.BorderSize), rRect.Left, rRect.Top, rRect.Left, rRect.Height)
-                            G.DrawLine(New Pen(cButton.BorderTopColor, cButton.BorderSize), rRect.Left, rRect.Top, rRect.Width, rRect.Top)
-                            G.DrawLine(New Pen(cButton.BorderBottomColor, cButton.BorderSize), rRect.Left, rRect.Height, rRect.Width, rRect.Height)
-                            G.DrawLine(New Pen(cButton.BorderRightColor, cButton.BorderSize), rRect.Width, rRect.Top, rRect.Width, rRect.Height)
+                            DrawEdge(G, cButton.BorderLeftColor, cButton.BorderSize, rRect.Left, rRect.Top, rRect.Left, rRect.Height)
+                            DrawEdge(G, cButton.BorderTopColor, cButton.BorderSize, rRect.Left, rRect.Top, rRect.Width, rRect.Top)
+                            DrawEdge(G, cButton.BorderBottomColor, cButton.BorderSize, rRect.Left, rRect.Height, rRect.Width, rRect.Height)
+                            DrawEdge(G, cButton.BorderRightColor, cButton.BorderSize, rRect.Width, rRect.Top, rRect.Width, rRect.Height)
                         End If
                         ' A pressed button swaps the side colours used on hover (right on the left
                         ' side, bottom on top), so the hover look is inverted.
                         If cButton.MouseState = VSToolbarButton.eMouseState.MouseDown Then
-                            G.DrawLine(New Pen(cButton.BorderRightColor, cButton.BorderSize), rRect.Left, rRect.Top, rRect.Left, rRect.Height)
-                            G.DrawLine(New Pen(cButton.BorderBottomColor, cButton.BorderSize), rRect.Left, rRect.Top, rRect.Width, rRect.Top)
-                            G.DrawLine(New Pen(cButton.BorderTopColor, cButton.BorderSize), rRect.Left, rRect.Height, rRect.Width, rRect.Height)
-                            G.DrawLine(New Pen(cButton.BorderLeftColor, cButton.BorderSize), rRect.Width, rRect.Top, rRect.Width, rRect.Height)
+                            DrawEdge(G, cButton.BorderRightColor, cButton.BorderSize, rRect.Left, rRect.Top, rRect.Left, rRect.Height)
+                            DrawEdge(G, cButton.BorderBottomColor, cButton.BorderSize, rRect.Left, rRect.Top, rRect.Width, rRect.Top)
+                            DrawEdge(G, cButton.BorderTopColor, cButton.BorderSize, rRect.Left, rRect.Height, rRect.Width, rRect.Height)
+                            DrawEdge(G, cButton.BorderLeftColor, cButton.BorderSize, rRect.Width, rRect.Top, rRect.Width, rRect.Height)
                         End If
                     End If
             End Select
         End If
+    End Sub
+
+    Private Sub DrawEdge(ByVal G As Graphics, ByVal cColor As Color, ByVal fWidth As Single, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+        Using P As New Pen(cColor, fWidth)
+            G.DrawLine(P, x1, y1, x2, y2)
+        End Using
     End Sub
 
     Private Sub DrawButtonImage(ByVal G As Graphics, ByVal cButton As VSToolbarButton)
@@ -300,9 +322,9 @@ Partial Public Class VSToolbar
         If cButton.Text = "" Then
         Else
             sSize = G.MeasureString(cButton.Text, cButton.TextFont)
-            ' CInt rounds halves to even. For example, Top 3 and Height 22 give 25 / 2 = 12.5,
-            ' which becomes 12.
-            iY = CInt((cButton.Top + cButton.Height) / 2)
+            ' CInt rounds halves to even. For example, Top 3 and Height 21 give 3 + 21 / 2 = 13.5,
+            ' which becomes 14.
+            iY = CInt(cButton.Top + cButton.Height / 2)
             iY = CInt(iY - (sSize.Height / 2 + cButton.TextOffsetY))
             Select Case cButton.TextAlign
                 Case VSToolbarButton.eTextAlign.Left
@@ -327,9 +349,13 @@ Partial Public Class VSToolbar
                 If cButton.DrawTextShadow Then
                     ' The shadow is drawn first, 1 pixel right and down, so the text is drawn on
                     ' top of it.
-                    G.DrawString(cButton.Text, cButton.TextFont, New SolidBrush(cButton.TextShadowColor), CSng(iX + 1), CSng(iY + 1))
+                    Using SB As New SolidBrush(cButton.TextShadowColor)
+                        G.DrawString(cButton.Text, cButton.TextFont, SB, CSng(iX + 1), CSng(iY + 1))
+                    End Using
                 End If
-                G.DrawString(cButton.Text, cButton.TextFont, New SolidBrush(cButton.TextColor), CSng(iX), CSng(iY))
+                Using TB As New SolidBrush(cButton.TextColor)
+                    G.DrawString(cButton.Text, cButton.TextFont, TB, CSng(iX), CSng(iY))
+                End Using
             End If
         End If
     End Sub
