@@ -163,6 +163,11 @@ Public Class AnalysisTests
             Assert.Equal("10.67", analysis.lblPrice.Text)
             Assert.Equal("20.00", analysis.lsvRequirement.Items(0).SubItems(6).Text)
             Assert.True(IO.File.Exists(IO.Path.Combine(AppPath(), "model.lp")))
+            ' With energy alone checked and raised to 3,050, its dual goes to energy and protein keeps its own.
+            analysis.lsvRequirement.Items(0).Checked = False
+            analysis.lsvRequirement.Items(1).SubItems(4).Text = "3,050"
+            analysis.Formulation_LP()
+            Assert.Equal({"0.22", "0.04"}, Column(analysis.lsvRequirement, 8))
 
             ' Fish meal's limit of 10 % as a minimum of 50 % cannot be met.
             analysis.lsvRawMaterial.Items(2).SubItems(5).Text = "50"

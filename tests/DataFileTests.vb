@@ -29,6 +29,14 @@ Public Class DataFileTests
             Assert.Equal("The database has been backed up.", message)
             Assert.Single(IO.Directory.GetFiles(backups, "*.FMB"))
             Assert.Equal("Before the price change", New DBUtil().DataLookUp("BackupFiles", "Description", "ID = 1"))
+            Dim lowerCase = IO.Path.Combine(backups, "Before.fmb")
+            CloseNextDialog(Sub() main.mnuBackup.PerformClick(),
+                            Sub(f)
+                                Dim backup = CType(f, frmBackup)
+                                backup.rdbBkFileName.Checked = True
+                                backup.txtBackupFileName.Text = lowerCase
+                                MessageOf(Sub() backup.btnOk.PerformClick())
+                            End Sub)
 
             TestDb.Execute("UPDATE Ingredient SET Price = 99 WHERE ID = 1")
             CloseNextDialog(Sub() main.mnuRestore.PerformClick(),
@@ -36,6 +44,18 @@ Public Class DataFileTests
                                 Dim restore = CType(f, frmRestore)
                                 restore.rdbDefaultRestore.Checked = True
                                 restore.lsvRestore.Items(0).Selected = True
+                                Answer(DialogResult.Yes)
+                                message = MessageOf(Sub() restore.btnOk.PerformClick())
+                            End Sub)
+            Assert.EndsWith("The database has been restored.", message)
+            Assert.Equal("8", New DBUtil().DataLookUp("Ingredient", "Price", "ID = 1"))
+
+            TestDb.Execute("UPDATE Ingredient SET Price = 99 WHERE ID = 1")
+            CloseNextDialog(Sub() main.mnuRestore.PerformClick(),
+                            Sub(f)
+                                Dim restore = CType(f, frmRestore)
+                                restore.rdbSelectedRestore.Checked = True
+                                restore.txtRestoreFileName.Text = lowerCase
                                 Answer(DialogResult.Yes)
                                 message = MessageOf(Sub() restore.btnOk.PerformClick())
                             End Sub)

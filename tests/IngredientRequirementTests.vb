@@ -103,6 +103,12 @@ Public Class IngredientRequirementTests
         Dim form = Shown(New frmRequirement(0))
         form.btnAdd.PerformClick()
         form.txtName.Text = "Broiler starter"
+        TestDb.Execute("UPDATE Nutrient SET IsDefault = False")
+        Answer(DialogResult.Yes)
+        MessageOf(Sub() form.cmdAdd.PerformClick())
+        Assert.Equal("", form.txtNutrientID.Text)
+        form.cmdCancel.PerformClick()
+        TestDb.Execute("UPDATE Nutrient SET IsDefault = True WHERE ID < 3")
         Answer(DialogResult.Yes)
         MessageOf(Sub() form.cmdAdd.PerformClick())
         Assert.Equal("1", form.txtNutrientID.Text)

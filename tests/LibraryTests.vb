@@ -96,5 +96,8 @@ Public Class LibraryTests
         boxes(0).Text = "ABCD"
         boxes(1).Text = "EFGH"
         Assert.Equal("ABCDEFGH", completed)
+        ctrl.Serial = "WXYZ-1234"
+        Assert.Equal("WXYZ1234", ctrl.Serial)
+        Assert.Equal("1234", boxes(1).Text)
     End Sub
 End Class
