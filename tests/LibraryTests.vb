@@ -101,3 +101,29 @@ Public Class LibraryTests
         Assert.Equal("1234", boxes(1).Text)
     End Sub
 End Class
+
+''' <summary>The MDI tab strips of BeldaBex, on the display the program's windows use.</summary>
+<Collection("Program")>
+Public Class MdiTabTests
+
+    <Fact>
+    Public Sub ATabGoesOnlyWhenItsWindowHasClosed()
+        Dim parent As New Form() With {.IsMdiContainer = True}
+        Dim tabs As New MDItabs(), navigator As New VSMDINav()
+        parent.Controls.AddRange({tabs, navigator})
+        parent.Show()
+        Dim kept As New Form() With {.MdiParent = parent}, closed As New Form() With {.MdiParent = parent}
+        AddHandler kept.FormClosing, Sub(sender, e) e.Cancel = True
+        For Each child In {kept, closed}
+            child.Show()
+            tabs.AddPage("Child", child)
+            navigator.AddPage("Child", child)
+        Next
+        kept.Close()
+        closed.Close()
+        Application.DoEvents()
+        Assert.Equal(1, tabs.TabCount)
+        Assert.Equal(1, navigator.Tabhost.Controls.Count)
+        parent.Dispose()
+    End Sub
+End Class
