@@ -33,7 +33,7 @@ Partial Public Class frmAnalysis
         strSQL = "SELECT ID, Name FROM Customer " & _
                  " WHERE (ID = ?)"
         With cnn
-            If .State = 1 Then .Close()
+            If .State = ConnectionState.Open Then .Close()
             .ConnectionString = strConn
             .Open()
         End With
@@ -78,7 +78,7 @@ Partial Public Class frmAnalysis
 
         strSQL = "SELECT * FROM Ingredient WHERE ID = ?"
         With cnn
-            If .State = 1 Then .Close()
+            If .State = ConnectionState.Open Then .Close()
             .ConnectionString = strConn
             .Open()
         End With
@@ -232,7 +232,7 @@ Partial Public Class frmAnalysis
         'gets order ID of ingredients in analysis for checking against ingredient count
         strSQL = "SELECT TOP 1 OrderID FROM AnaIng WHERE (AnaID = " & AnalyseID & ") ORDER BY OrderID DESC"
         With cnn
-            If .State = 1 Then .Close()
+            If .State = ConnectionState.Open Then .Close()
             .ConnectionString = strConn
             .Open()
         End With

@@ -113,7 +113,7 @@ Public Class frmNutrient
     ''' </summary>
     Private Sub txtName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtName.KeyDown
         If ActionFlag = "Add" Or ActionFlag = "Edit" Then
-            If e.KeyCode = 13 Then
+            If e.KeyCode = Keys.Enter Then
                 cboType.Focus()
             End If
         End If
@@ -540,7 +540,7 @@ Public Class frmNutrient
 
     Private Sub cboOption_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboOption.KeyDown
         If ActionFlag = "Add" Or ActionFlag = "Edit" Then
-            If e.KeyCode = 13 Then
+            If e.KeyCode = Keys.Enter Then
                 txtDescription.Focus()
             End If
         End If
@@ -548,7 +548,7 @@ Public Class frmNutrient
 
     Private Sub cboType_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboType.KeyDown
         If ActionFlag = "Add" Or ActionFlag = "Edit" Then
-            If e.KeyCode = 13 Then
+            If e.KeyCode = Keys.Enter Then
                 cboUnit.Focus()
             End If
         End If
@@ -556,7 +556,7 @@ Public Class frmNutrient
 
     Private Sub cboUnit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboUnit.KeyDown
         If ActionFlag = "Add" Or ActionFlag = "Edit" Then
-            If e.KeyCode = 13 Then
+            If e.KeyCode = Keys.Enter Then
                 chkDefault.Focus()
             End If
         End If

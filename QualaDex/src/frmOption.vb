@@ -104,7 +104,7 @@ Public Class frmOption
         With Conn
             ' State 1 is ConnectionState.Open. The connection is closed and reopened with strConn
             ' before each query.
-            If .State = 1 Then .Close()
+            If .State = ConnectionState.Open Then .Close()
             .ConnectionString = strConn
             .Open()
         End With
@@ -118,7 +118,7 @@ Public Class frmOption
         'IngGroup
         strCmd = "SELECT * FROM IngGroup ORDER BY ID"
         With Conn
-            If .State = 1 Then .Close()
+            If .State = ConnectionState.Open Then .Close()
             .ConnectionString = strConn
             .Open()
         End With
@@ -133,7 +133,7 @@ Public Class frmOption
         'Unit
         strCmd = "SELECT * FROM Unit ORDER BY ID"
         With Conn
-            If .State = 1 Then .Close()
+            If .State = ConnectionState.Open Then .Close()
             .ConnectionString = strConn
             .Open()
         End With
@@ -705,7 +705,7 @@ Public Class frmOption
         AddSave = True
         Try
             With Conn
-                If .State = 1 Then .Close()
+                If .State = ConnectionState.Open Then .Close()
                 .ConnectionString = strConn
                 .Open()
             End With
@@ -739,7 +739,7 @@ Public Class frmOption
         EditSave = True
         Try
             With Conn
-                If .State = 1 Then .Close()
+                If .State = ConnectionState.Open Then .Close()
                 .ConnectionString = strConn
                 .Open()
             End With
