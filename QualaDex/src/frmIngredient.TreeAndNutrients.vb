@@ -296,7 +296,7 @@ Partial Public Class frmIngredient
 		If e.KeyCode = Keys.Enter Then
 			If InitOption = 0 Then
 				If tvwIngredient.SelectedNode.Tag Is Nothing Then Exit Sub
-				CType(lstIngredient, ListControl).SelectedValue = tvwIngredient.SelectedNode.Tag
+				lstIngredient.SelectedValue = tvwIngredient.SelectedNode.Tag
 				EditData()
 			Else
 				If tvwIngredient.SelectedNode.Tag Is Nothing Then Exit Sub

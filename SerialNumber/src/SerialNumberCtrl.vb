@@ -490,7 +490,7 @@ Partial Public Class SerialNumberCtrl
         ' The key is complete when the trimmed groups together hold exactly m_MaxCharsPerBox times
         ' the visible box count. For example, 3 boxes of 5 need 15 characters, and spaces at group
         ' edges do not count.
-        Return (CBool(IIf(NumberOfCharsEntered = m_MaxCharsPerBox * m_BoxesNum, True, False)))
+        Return NumberOfCharsEntered = m_MaxCharsPerBox * m_BoxesNum
 
     End Function
 
