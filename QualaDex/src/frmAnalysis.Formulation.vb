@@ -27,17 +27,17 @@ Partial Public Class frmAnalysis
         Dim NutIngValue As Double
         Dim NutMin, NutMax As Double
         Dim RequirementNutrientSelectedCount As Integer '  CCheck
-        Dim ps() As Double
-        Dim upRHS(), loRHS() As Double
+        Dim Duals() As Double
+        Dim ObjFrom(), ObjTill() As Double
         Dim _Ingredientcount, _Rowcount As Integer
 
         Dim iR, iC As Integer
-        Dim Status_Renamed As Integer
+        Dim Status As Integer
         Dim strValue As String
 
         ' Decalre Local VARIABLES
         NumVar = 0
-        Status_Renamed = 0
+        Status = 0
         DBUtil = New DBUtil
         ' Display Message
         Dim frmSta As New frmStatus
@@ -57,9 +57,9 @@ Partial Public Class frmAnalysis
 
         'Error check -
         'Unable to create new model
-        If NumVar = 0 Then Status_Renamed = 1
+        If NumVar = 0 Then Status = 1
 
-        If Status_Renamed = 0 Then
+        If Status = 0 Then
 
             'Set variable name
             For iC = 1 To IngredientCount
@@ -69,7 +69,7 @@ Partial Public Class frmAnalysis
             Next
         End If
 
-        If Status_Renamed = 0 Then
+        If Status = 0 Then
 
             ' Set rowmode
             LPSolve.set_add_rowmode(NumVar, True)
@@ -89,7 +89,7 @@ Partial Public Class frmAnalysis
             ' lp_solve; 1 is LE, 2 is GE). Limits below in percent and the dual offsets used by
             ' AddReqNutReducedCost both depend on this row coming first.
             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 3, 1000) = False Then
-                Status_Renamed = 3
+                Status = 3
             End If
 
             ' if the requisite has been selected. Then set only ONE(1) constrain
@@ -124,29 +124,29 @@ Partial Public Class frmAnalysis
                     If NutMin <> 0 AndAlso NutMax <> 0 Then
                         If NutMin = NutMax Then
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 3, NutMin) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         Else
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 2, NutMin) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 1, NutMax) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         End If
                     ElseIf NutMin <> 0 OrElse NutMax <> 0 Then
                         If NutMin > NutMax Then
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 2, NutMin) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         ElseIf NutMax > NutMin Then
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 1, NutMax) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         End If
                     End If
 
-                    If (Status_Renamed = 3) Then
+                    If (Status = 3) Then
                         Exit For
                     End If
                 Next
@@ -171,29 +171,29 @@ Partial Public Class frmAnalysis
                     If NutMin <> 0 AndAlso NutMax <> 0 Then
                         If NutMin = NutMax Then
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 3, NutMin) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         Else
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 2, NutMin) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 1, NutMax) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         End If
                     ElseIf NutMin <> 0 OrElse NutMax <> 0 Then
                         If NutMin > NutMax Then
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 2, NutMin) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         ElseIf NutMax > NutMin Then
                             If LPSolve.add_constraintex(NumVar, IngredientCount, RowData(0), ColumnNo(0), 1, NutMax) = False Then
-                                Status_Renamed = 3
+                                Status = 3
                             End If
                         End If
                     End If
 
-                    If (Status_Renamed = 3) Then
+                    If (Status = 3) Then
                         Exit For
                     End If
                 Next
@@ -234,7 +234,7 @@ Partial Public Class frmAnalysis
         End If
 
 
-        If (Status_Renamed = 0) Then
+        If (Status = 0) Then
 
             LPSolve.set_add_rowmode(NumVar, False)
 
@@ -246,7 +246,7 @@ Partial Public Class frmAnalysis
             Next
 
             If LPSolve.set_obj_fnex(NumVar, IngredientCount, RowData(0), ColumnNo(0)) = False Then
-                Status_Renamed = 4
+                Status = 4
             End If
 
         End If
@@ -256,33 +256,33 @@ Partial Public Class frmAnalysis
         ' Solve the model
         LPSolve.print_str(NumVar, "Solve problem" & vbLf)
 
-        If Status_Renamed = 0 Then
+        If Status = 0 Then
 
-            Status_Renamed = LPSolve.solve(NumVar)
+            Status = LPSolve.solve(NumVar)
             ' The model file is overwritten on every solve.
             LPSolve.write_lp(NumVar, AppPath() & "\model.lp")
             strValue = ""
             ' lp_solve results: 0 optimal, 1 suboptimal, 2 infeasible. Any other result shows no
             ' message and leaves both lists unchanged.
-            Select Case Status_Renamed
+            Select Case Status
                 Case 2
-                    Status_Renamed = 5
+                    Status = 5
                     MessageBox.Show(AnaResMgr.GetString("MsgInfeasible"), AnaResMgr.GetString("MsgCaption"), MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 Case 0 'Optimum solution found
-                    Status_Renamed = 0
+                    Status = 0
                     ' Add Ingreidnt to Requirement's ListView control
                     _Ingredientcount = lpsolve55.get_Ncolumns(NumVar)
                     _Rowcount = lpsolve55.get_Nrows(NumVar)
                     RowData = New Double(_Ingredientcount) {}
                     lpsolve55.get_variables(NumVar, RowData(0))
-                    upRHS = New Double(_Ingredientcount) {}
-                    loRHS = New Double(_Ingredientcount) {}
-                    lpsolve55.get_sensitivity_obj(NumVar, upRHS(0), loRHS(0))
+                    ObjFrom = New Double(_Ingredientcount) {}
+                    ObjTill = New Double(_Ingredientcount) {}
+                    lpsolve55.get_sensitivity_obj(NumVar, ObjFrom(0), ObjTill(0))
                     ' counting name of constrr and variable
-                    ReDim ps(_Ingredientcount + _Rowcount)
+                    ReDim Duals(_Ingredientcount + _Rowcount)
 
-                    lpsolve55.get_dual_solution(NumVar, ps(0))
+                    lpsolve55.get_dual_solution(NumVar, Duals(0))
 
                     LPSolve.print_str(NumVar, "Objective, solution and dual value" & vbLf)
                     LPSolve.print_objective(NumVar)
@@ -292,9 +292,9 @@ Partial Public Class frmAnalysis
                     ' Stops further solver output going to Output.txt.
                     LPSolve.set_outputfile(NumVar, "")
 
-                    ' upRHS and loRHS fill the Lowers and Uppers parameters in that order.
-                    AddIngShadowPrice(RowData, upRHS, loRHS)
-                    AddReqNutReducedCost(ps)
+                    ' ObjFrom and ObjTill fill the Lowers and Uppers parameters in that order.
+                    AddIngShadowPrice(RowData, ObjFrom, ObjTill)
+                    AddReqNutReducedCost(Duals)
 
                     ' Call calculate function
                     Me.CalculateQuantity()
