@@ -58,11 +58,6 @@ Public Class MDItabs
             checkAutohide()
         End If
     End Sub
-    Private Sub MDIClose(sender As Object, e As System.ComponentModel.CancelEventArgs)
-
-        RemovePage(CType(sender, Form))
-
-    End Sub
     Private Sub MDIClosed(sender As Object, e As FormClosedEventArgs)
 
         RemovePage(CType(sender, Form))

@@ -187,9 +187,6 @@ Public Class VSMDINav
     Private Sub MDIActive(sender As Object, e As System.EventArgs)
         SelectPage(CType(sender, Form))
     End Sub
-    Private Sub MDIClose(sender As Object, e As System.ComponentModel.CancelEventArgs)
-        RemovePage(CType(sender, Form))
-    End Sub
     Private Sub MDIClosed(sender As Object, e As System.EventArgs)
         RemovePage(CType(sender, Form))
     End Sub
