@@ -590,11 +590,10 @@ Partial Public Class frmAnalysis
     End Sub
 
     Private Sub txtADFI_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtADFI.LostFocus
-        If txtADFI.Text = String.Empty Then
-            ' Empty text becomes 0 before CSng converts it.
+        If Not IsNumeric(txtADFI.Text) Then
+            ' Empty text, or a lone "-" or ".", becomes 0 before CSng converts it.
             txtADFI.Text = "0"
         End If
-        If Not IsNumeric(txtADFI.Text) Then txtADFI.Text = "0"
         txtADFI.Text = CSng(txtADFI.Text).ToString("#,##0.00")
     End Sub
 
