@@ -171,9 +171,10 @@ Public Class SoundPlayer
     End Function
     ''' <summary>
     ''' mVID is appended after a space. When it is empty, sCommand is sent unchanged. No return
-    ''' string is requested, and errors are raised only when bCheckError is True.
+    ''' string is requested, and errors are raised only when bCheckError is True. Returns True when
+    ''' an error was raised.
     ''' </summary>
-    Private Sub SendMCICommand(ByVal sCommand As String, ByVal mVID As String, ByVal bCheckError As Boolean)
+    Private Function SendMCICommand(ByVal sCommand As String, ByVal mVID As String, ByVal bCheckError As Boolean) As Boolean
         Dim lError As Integer
         Dim sError As String
         Dim sBuff As String
@@ -190,9 +191,11 @@ Public Class SoundPlayer
             sError = getMCIError(lError)
             If sError.Length > 0 Then
                 RaiseEvent MCIError(sError)
+                Return True
             End If
         End If
-    End Sub
+        Return False
+    End Function
     Private Sub getTotalFrames()
         Dim mBuffer As New String(ChrW(0), 128)
         Dim sCmd As String
@@ -293,12 +296,7 @@ Public Class SoundPlayer
         ' string.
         Dim Cmd As String = ("open " _
                     + (GetDosPath(m_Filename) + (" type MPEGVideo alias " + m_Alias)))
-        Dim lOpenErr As Integer = mciSendString(Cmd, CStr(0&), 0, 0)
-        Dim sOpenErr As String = getMCIError(lOpenErr)
-        If sOpenErr.Length > 0 Then
-            RaiseEvent MCIError(sOpenErr)
-            Return
-        End If
+        If SendMCICommand(Cmd, "", True) Then Return
         getTotalFrames()
         GetPosition()
         m_FileOpen = True
