@@ -192,4 +192,17 @@ Public Class AnalysisTests
             CloseMain(main)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub MatrixDeterminantAndInverseHoldForEveryGridSize()
+        Dim matrix As New clsMatrix
+        Dim singular As Boolean
+        Assert.Equal(5.0F, matrix.Determinant(New Single(,) {{5}}))
+        Assert.Equal(-6.0F, matrix.Determinant(New Single(,) {{0, 1, 0, 0}, {1, 0, 0, 0}, {0, 0, 2, 0}, {0, 0, 0, 3}}))
+        ' A zero pivot with only a negative value below it, and a row already done that holds the
+        ' next pivot's value.
+        Assert.Equal(New Single(,) {{0, -1}, {1, 0}}, matrix.MatrixInverse(New Single(,) {{0, 1}, {-1, 0}}, singular))
+        Assert.Equal(New Single(,) {{1, -1}, {0, 1}}, matrix.MatrixInverse(New Single(,) {{1, 1}, {0, 1}}, singular))
+        Assert.False(singular)
+    End Sub
 End Class

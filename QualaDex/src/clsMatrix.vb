@@ -44,14 +44,13 @@ Public Class clsMatrix
         Dim iRow As Integer
         Dim MaxItemVal As Single
 
-        ' Find the largest element in column j in rows j to n:
-        MaxItemVal = mA(j, j)
-        ' This compares signed values, not magnitudes.
+        ' Find the element of largest magnitude in column j in rows j to n:
+        MaxItemVal = Math.Abs(mA(j, j))
         For iRow = j + 1 To UBound(mA, 1)
-            If mA(iRow, j) > MaxItemVal Then MaxItemVal = mA(iRow, j)
+            If Math.Abs(mA(iRow, j)) > MaxItemVal Then MaxItemVal = Math.Abs(mA(iRow, j))
         Next iRow
-        For iRow = 0 To UBound(mA, 1)
-            If MaxItemVal = mA(iRow, j) Then
+        For iRow = j To UBound(mA, 1)
+            If MaxItemVal = Math.Abs(mA(iRow, j)) Then
                 Return (iRow)
             End If
         Next iRow
@@ -148,16 +147,32 @@ Public Class clsMatrix
         'Created On : 30-Jun-2004
 
         Dim mTemp(,) As Single, iRowCount As Integer, iColCount As Integer
-        Dim iNoOfRows As Integer
+        Dim iNoOfRows As Integer, iMinorCol As Integer
         Dim Multiply As Single, dblSumLeft As Single, dblSumRight As Single
 
 
         iNoOfRows = UBound(mA, 1)
 
 
-        ' Upper bounds of 1 or less use the 2 by 2 formula directly.
+        ' An upper bound of 0 is a single value, and 1 uses the 2 by 2 formula directly.
+        If iNoOfRows = 0 Then Return (mA(0, 0))
         If (iNoOfRows <= 1) Then
             Return (mA(0, 0) * mA(1, 1) - mA(0, 1) * mA(1, 0))
+        End If
+
+        ' The wrap-around rule below holds only for 3 by 3, so larger grids expand along the
+        ' first row into the determinants of their minors.
+        If iNoOfRows >= 3 Then
+            For iColCount = 0 To iNoOfRows
+                ReDim mTemp(iNoOfRows - 1, iNoOfRows - 1)
+                For iRowCount = 1 To iNoOfRows
+                    For iMinorCol = 0 To iNoOfRows - 1
+                        mTemp(iRowCount - 1, iMinorCol) = mA(iRowCount, If(iMinorCol < iColCount, iMinorCol, iMinorCol + 1))
+                    Next
+                Next
+                dblSumLeft = dblSumLeft + (1 - 2 * (iColCount Mod 2)) * mA(0, iColCount) * Determinant(mTemp)
+            Next
+            Return (dblSumLeft)
         End If
 
         ' The first columns are repeated after the grid so diagonals can wrap. For 3 by 3,
