@@ -38,6 +38,13 @@ Public Class IngredientRequirementTests
         TestDb.Fresh()
         AddNutrients()
         Dim form = Shown(New frmIngredient(0))
+        form.btnAdd.PerformClick()
+        TestDb.Execute("UPDATE Nutrient SET IsDefault = False")
+        Answer(DialogResult.Yes)
+        MessageOf(Sub() form.cmdAdd.PerformClick())
+        Assert.Equal("", form.txtNutrientID.Text)
+        form.cmdCancel.PerformClick()
+        TestDb.Execute("UPDATE Nutrient SET IsDefault = True WHERE ID < 3")
         For Each ing In {("Corn", "7.50"), ("Soybean meal", "15")}
             form.btnAdd.PerformClick()
             form.txtIngName.Text = ing.Item1

@@ -216,7 +216,7 @@ Partial Public Class frmIngredient
             Me.txtNutrientID.SelectAll()
 
         End Try
-        objReader.Close()
+        If objReader IsNot Nothing Then objReader.Close()
         objConnect.Close()
 
     End Sub
@@ -434,6 +434,7 @@ Partial Public Class frmIngredient
             If MessageBox.Show(MyResMgr.GetString("MsgDefaultNut"), MyResMgr.GetString("MsgCaption"), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 AutoAddNutrient = True
                 Find_Default_NutID()
+                AutoAddNutrient = IsFindDefaultNut
             End If
         End If
         ClearNutrientData()
