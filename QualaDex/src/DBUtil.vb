@@ -214,6 +214,9 @@ Public Class DBUtil
                 DBDataAdapter.SelectCommand = New OleDbCommand(Selection, DBConnection)
                 Try
                     CmdBuilder = New OleDbCommandBuilder(DBDataAdapter)
+                    ' The backup's rows replace the table's, so the rows there now go first.
+                    If DBConnection.State <> ConnectionState.Open Then DBConnection.Open()
+                    Call New OleDbCommand("DELETE * FROM " & Table, DBConnection).ExecuteNonQuery()
                     DBDataAdapter.Update(DBDataSet, Table)
                 Catch ex As System.Exception
                     MessageBox.Show(ex.Message & ".source=" & ex.Source & "in table" & Table)
