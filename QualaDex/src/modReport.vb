@@ -145,11 +145,12 @@ Module modReport
                 .SetValue(", ", 7)
                 .SetValue(CStr(IngNum), 8)
             End With
-            ' The # marks delimit a Jet date literal.
-            strSQL = String.Concat(strVal) & ", #" & DBUtil.Null_String(ds.Tables("RptAnaHead").Rows(i)("CreatedOn"), "") & _
-                     "#, '" & SqlText(DBUtil.Null_String(ds.Tables("RptAnaHead").Rows(i)("Description"), "")) & "')"
+            ' The date goes as a parameter, so neither the locale's date format nor a null reaches the SQL.
+            strSQL = String.Concat(strVal) & ", ?, '" & SqlText(DBUtil.Null_String(ds.Tables("RptAnaHead").Rows(i)("Description"), "")) & "')"
             With cmd
                 .CommandText = strSQL
+                .Parameters.Clear()
+                .Parameters.AddWithValue("CreatedOn", ds.Tables("RptAnaHead").Rows(i)("CreatedOn"))
                 .ExecuteNonQuery()
             End With
         Next i
