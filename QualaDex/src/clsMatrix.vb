@@ -163,8 +163,8 @@ Public Class clsMatrix
         ' The wrap-around rule below holds only for 3 by 3, so larger grids expand along the
         ' first row into the determinants of their minors.
         If iNoOfRows >= 3 Then
+            ReDim mTemp(iNoOfRows - 1, iNoOfRows - 1)
             For iColCount = 0 To iNoOfRows
-                ReDim mTemp(iNoOfRows - 1, iNoOfRows - 1)
                 For iRowCount = 1 To iNoOfRows
                     For iMinorCol = 0 To iNoOfRows - 1
                         mTemp(iRowCount - 1, iMinorCol) = mA(iRowCount, If(iMinorCol < iColCount, iMinorCol, iMinorCol + 1))
